@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbAltLastSeq As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAltFirstSeq As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAltSecondDelim As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAltFirstDelim As System.Windows.Forms.ComboBox
+    Friend WithEvents txtAltFirstConst As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtAltSecondDelim As System.Windows.Forms.TextBox
+    Friend WithEvents txtAltFirstDelim As System.Windows.Forms.TextBox
+    Friend WithEvents txtAltLastConst As System.Windows.Forms.TextBox
+    Friend WithEvents txtAltLastNum As System.Windows.Forms.TextBox
+    Friend WithEvents txtAltFirstNum As System.Windows.Forms.TextBox
+    Friend WithEvents lblAlt4 As System.Windows.Forms.Label
+    Friend WithEvents lblAlt3 As System.Windows.Forms.Label
+    Friend WithEvents lblAlt2 As System.Windows.Forms.Label
+    Friend WithEvents lblAlt1 As System.Windows.Forms.Label
+    Friend WithEvents txtCompLastNum4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompFirstNum4 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCompDelim3 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCompLastNum3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompFirstNum3 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCompDelim2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCompLastNum2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompFirstNum2 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCompDelim1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCompLastNum1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompFirstNum1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompDelim3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompDelim2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtCompDelim1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblComp4 As System.Windows.Forms.Label
+    Friend WithEvents lblComp3 As System.Windows.Forms.Label
+    Friend WithEvents lblComp2 As System.Windows.Forms.Label
+    Friend WithEvents lblComp1 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveLabels As System.Windows.Forms.Button
+    Friend WithEvents btnImportLabels As System.Windows.Forms.Button
+    Friend WithEvents btnClearLabel As System.Windows.Forms.Button
+    Friend WithEvents btnDeleteLabel As System.Windows.Forms.Button
+    Friend WithEvents btnAddLabel As System.Windows.Forms.Button
+    Friend WithEvents lstLabels As System.Windows.Forms.ListBox
+    Friend WithEvents txtLabelText As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
