@@ -20,7 +20,7 @@ Public Class Labels
 
 
     'array of text to print on label
-    Default Public Property label(ByVal Index As Integer) As String
+    Default Public Property Item(ByVal Index As Integer) As String
         Get
             ' Index must be from 0 to TotalLabels - 1, or ArrayList throws
             ' ArgumentOutOfRangeException.

@@ -3,6 +3,7 @@
 ''' its LabelTitle.
 ''' </summary>
 Public Class clsLabelDefinitions
+    Inherits Labels
     ''' <summary>
     ''' A Microsoft.VisualBasic.Collection matches string keys without regard to letter case, and
     ''' Add throws ArgumentException for a key it already holds.

@@ -39,6 +39,13 @@ Partial Public Class frmMain
         ' in a debug build.
         Debug.WriteLine("Landscape (start) = " & e.PageSettings.Landscape.ToString)
 
+        ' Mono's printer Graphics places text in points whatever the page unit, so a page sent to the
+        ' printer is drawn in points scaled to hundredths of an inch, where text and shapes agree.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
+
         ' This CASE statement finds out which type of label we have to print and calls the appropriate section.
         ' Earlier code handles what to do when user clicks the "Print" button, basically it ensures that there
         ' are some labels to print, and makes sure that the printer is turned on.
@@ -199,6 +206,16 @@ Partial Public Class frmMain
             nThisLabel = 0
         End If
         Debug.WriteLine("Landscape (stop) = " & e.PageSettings.Landscape.ToString)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's preview draws every page upright whatever Landscape says, so a landscape page being
+    ''' previewed there is given its paper turned on its side.
+    ''' </summary>
+    Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso PrintDocument1.PrintController.IsPreview AndAlso e.PageSettings.Landscape Then
+            e.PageSettings.PaperSize = New System.Drawing.Printing.PaperSize(e.PageSettings.PaperSize.PaperName, e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
+        End If
     End Sub
 
     #Region "Tab page generation and refreshing"

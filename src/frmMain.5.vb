@@ -602,6 +602,7 @@ Partial Public Class frmMain
        WayLanlockToolStripMenuItem1.Checked = False
        InterlockToolStripMenuItem.Checked = False
        SwingFrameToolStripMenuItem.Checked = False
+       SwingFrameSingleToolStripMenuItem.Checked = False
 
        PortSTIIToolStripMenuItem.Checked = False
        PortSCSimplexToolStripMenuItem.Checked = False

@@ -564,10 +564,11 @@ Partial Public Class frmMain
         Dim oLabelDetail As New clsLabelDetail
         oLabelDetail = CType(Labels.LabelDefinitions(sKey), clsLabelDetail)
         Dim LabelRec As Rectangle = oLabelDetail.Size
-        ' Measuring with the printer's own Graphics gives sizes in the units that printer renders
-        ' with, so the result matches the printed output rather than the screen. With no valid
-        ' printer this call throws.
-        Dim Measure As Graphics = PrintDocument1.PrinterSettings.CreateMeasurementGraphics()
+        ' Measured in hundredths of an inch, the units a printed page is drawn in, so the result
+        ' matches the printed output rather than the screen.
+        Dim Measure As Graphics = Graphics.FromImage(New Bitmap(1, 1))
+        Measure.PageUnit = GraphicsUnit.Inch
+        Measure.PageScale = 0.01F
         Debug.WriteLine(myLabels.Name)
         ' Only the text at the current index nThisLabel is measured, against the font in
         ' Labels.Font.
@@ -585,7 +586,9 @@ Partial Public Class frmMain
         LabelTooBig = False
         oLabelDetail = CType(Labels.LabelDefinitions(sLabelName), clsLabelDetail)
         Dim LabelRec As Rectangle = oLabelDetail.Size
-        Dim Measure As Graphics = PrintDocument1.PrinterSettings.CreateMeasurementGraphics()
+        Dim Measure As Graphics = Graphics.FromImage(New Bitmap(1, 1))
+        Measure.PageUnit = GraphicsUnit.Inch
+        Measure.PageScale = 0.01F
         Debug.WriteLine(myLabels.Name)
         Dim textSize As SizeF = Measure.MeasureString(myLabels(nThisLabel), Labels.Font)
         ' The same measurement as CheckFit. A True result is what makes the print routines cancel

@@ -573,6 +573,262 @@ Partial Public Class frmMain
 
     End Sub
 
+#Region " Single Cells "
+
+    ' One label a cell of StripSize, LabelsPerRow cells a row: the layout of PrintMegabandOutlets.
+
+    Private Sub PrintGlobalSinglesPanel(ByVal e As PrintPageEventArgs)
+        PrintMegabandOutlets(e)
+    End Sub
+
+    Private Sub PrintGlobalPanelBottom(ByVal e As PrintPageEventArgs)
+        PrintMegabandOutlets(e)
+    End Sub
+
+    Private Sub PrintSwingFrameSingle(ByVal e As PrintPageEventArgs)
+        PrintMegabandOutlets(e)
+    End Sub
+
+#End Region
+
+#Region " Port Strips "
+
+    ''' <summary>
+    ''' Prints one landscape page of port strips per call, starting at nThisLabel. A strip of
+    ''' StripSize holds Count cells of Size spread evenly along it; where fewer than Count fit
+    ''' across, the cells wrap to a further line inside the strip. LabelsPerRow \ Count strips make
+    ''' a row and RowsPerPage rows a page.
+    ''' </summary>
+    Private Sub PrintPortStrips(ByVal e As PrintPageEventArgs)
+
+        e.PageSettings.Landscape = True
+
+        Dim bTooBig As Boolean
+        Dim nRow As Integer
+        Dim nStrip As Integer
+        Dim nCell As Integer
+        Dim nStripsPerRow As Integer
+        Dim nCellsAcross As Integer
+        Dim nLines As Integer
+        Dim nGapX As Single
+        Dim nGapY As Single
+        Dim nStripLeft As Single
+        Dim nStripTop As Single
+        Dim nTop As Single
+        Dim nLabelLeft As Single
+        Dim thisLabelDetail As clsLabelDetail
+        Dim myBrush As SolidBrush
+        Dim labelSize As Rectangle
+        Dim stripSize As SizeF
+        Dim textSize As SizeF
+        Dim MyLeftMargin As Integer = 20
+        Dim MyTopMargin As Integer = 20
+
+        myBrush = New SolidBrush(Labels.Colour)
+
+        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+
+        labelSize = thisLabelDetail.Size
+        stripSize = thisLabelDetail.StripSize
+
+        ' Verify the label will fit
+
+        bTooBig = LabelTooBig(thisLabelDetail.LabelTitle)
+
+        If bTooBig = True Then
+            MessageBox.Show("The text is too large to fit this label.  Please reduce the amount of text or the size of the font.", "Printing Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' allow the user to change the text
+            e.Cancel = True
+            Exit Sub          'If there was a error then exit the sub
+        End If
+
+        ' Cells that fit across the strip, the lines they take, and the even gaps around them.
+        ' Example: 12 cells 63 wide on a strip 394 wide give two lines of six.
+        nCellsAcross = Min(CInt(thisLabelDetail.Count), CInt(Floor(stripSize.Width / labelSize.Width)))
+        nLines = CInt(Ceiling(thisLabelDetail.Count / nCellsAcross))
+        nGapX = (stripSize.Width - nCellsAcross * labelSize.Width) / (nCellsAcross + 1)
+        nGapY = (stripSize.Height - nLines * labelSize.Height) / (nLines + 1)
+        nStripsPerRow = thisLabelDetail.LabelsPerRow \ thisLabelDetail.Count
+
+        PrintLabelName(e.Graphics)
+
+        Do
+            nStripLeft = MyLeftMargin + stripSize.Width * nStrip
+            nStripTop = MyTopMargin + stripSize.Height * nRow
+
+            With e.Graphics
+                .DrawRectangle(System.Drawing.Pens.Black, nStripLeft, nStripTop, stripSize.Width, stripSize.Height)
+
+                ' Each cell of the strip takes the next label.
+                Do
+                    textSize = .MeasureString(myLabels.Item(nThisLabel), Labels.Font)
+
+                    nLabelLeft = nStripLeft + nGapX + (nGapX + labelSize.Width) * (nCell Mod nCellsAcross)
+                    nTop = nStripTop + nGapY + (nGapY + labelSize.Height) * (nCell \ nCellsAcross)
+
+                    .FillRectangle(New SolidBrush(Labels.BackgroundColour), nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+
+                    .DrawRectangle(System.Drawing.Pens.Black, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+
+                    .DrawString(myLabels.Item(nThisLabel), _
+                                Labels.Font, _
+                                myBrush, _
+                                nLabelLeft + (labelSize.Width - textSize.Width) / 2, _
+                                nTop + (labelSize.Height - textSize.Height) / 2)
+
+                    nCell += 1
+                    nThisLabel += 1
+
+                Loop While Not (nCell = thisLabelDetail.Count Or nThisLabel = myLabels.TotalLabels)
+            End With
+
+            nCell = 0
+            nStrip += 1
+
+            If nStrip = nStripsPerRow Then
+                nRow += 1
+                nStrip = 0
+            End If
+
+        Loop While Not (nRow = thisLabelDetail.RowsPerPage Or nThisLabel = myLabels.TotalLabels)
+
+        '  More than just one page to print
+        If nThisLabel = myLabels.TotalLabels Then
+            e.HasMorePages = False
+        Else
+            e.HasMorePages = True
+        End If
+
+        PrintPreviewDialog1.Invalidate()
+
+    End Sub
+
+    Private Sub PrintAlphaSnap12Port(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintAlphaSnap16Port(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintAlphaSnap24Port(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintGlobalPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintGlobalPanelBottomPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintLanslidePanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintRapidNetPanelAllPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintShieldedECOPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintUnShieldedECOPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintShieldedC6ECOPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintUnShieldedC6ECOPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintMegaband24Port(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSKSPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintIDPanelPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintFourPortRapidNetPanelPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintRapidNetPanelFourPortSingle(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub Print48PortRapidNetPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSCSimplexPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintLCFibrePanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintMTRJPanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSTFibrePanel(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintRapidNetSubFloorBoxPorts(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSwingFrame(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintTripleOutlet(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintTwinLegrandOutlet(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintLanLock3(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintLanLock6(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSubFloorBox8(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSubFloorBox12(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSubFloorBox16(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+    Private Sub PrintSubFloorBox24(ByVal e As PrintPageEventArgs)
+        PrintPortStrips(e)
+    End Sub
+
+#End Region
+
 #Region " Sc Duplex Panels"
 
     Private Sub PrintSCDuplexPanel(ByVal e As PrintPageEventArgs)
@@ -764,7 +1020,7 @@ Partial Public Class frmMain
 
             ' The picture file is named by the image index; for example, index 3 loads
             ' "images\3.jpg" under the start-up folder.
-            pictboxProduct.Image = Image.FromFile(strPath & "\images\" & nImageIndex & ".jpg")
+            pictboxProduct.Image = Image.FromFile(System.IO.Path.Combine(strPath, "images", nImageIndex & ".jpg"))
 
             ' Any failure above, such as a missing image file, is swallowed and
             ' NumberOfPrintedPages is skipped.
