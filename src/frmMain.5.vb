@@ -352,7 +352,7 @@ Partial Public Class frmMain
        RefreshCompleteListing()
    End Sub
 
-   Private Sub btnImportLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportLabels.Click
+   Private Sub btnImportLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportLabels.Click, ToolStripButton1.Click
        Dim myFileDialog As New OpenFileDialog
        myFileDialog.Filter = "CSV Files (*.csv)|*.csv"
        myFileDialog.InitialDirectory = GetFolderPath(SpecialFolder.Personal)
@@ -380,12 +380,17 @@ Partial Public Class frmMain
 
    End Sub
 
-   Private Sub btnSaveLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLabels.Click
+   Private Sub btnSaveLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLabels.Click, SaveLabelTextToolStripMenuItem.Click, ToolStripButton2.Click
        Dim mySaveDialog As New SaveFileDialog
        mySaveDialog.Filter = "CSV Files (*.csv)|*.csv"
        mySaveDialog.InitialDirectory = GetFolderPath(SpecialFolder.Personal)
        If mySaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-
+           ' One label a line, in order: what btnImportLabels_Click reads back.
+           Dim myFileStream As New StreamWriter(mySaveDialog.FileName)
+           For i As Integer = 0 To myLabels.TotalLabels - 1
+               myFileStream.WriteLine(myLabels.Item(i))
+           Next
+           myFileStream.Close()
        End If
 
    End Sub
@@ -510,7 +515,7 @@ Partial Public Class frmMain
    ''' End stops the process at once without raising the form's closing events. Anything that must
    ''' run on exit has to come before it.
    ''' </summary>
-   Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+   Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripButton8.Click
        PrintPreviewDialog1.Dispose()
        PageSetupDialog1.Dispose()
        PrintDialog1.Dispose()
@@ -553,6 +558,14 @@ Partial Public Class frmMain
 
    Private Sub HelpForAlphaLabelsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpForAlphaLabelsToolStripMenuItem.Click
        Help.ShowHelp(Me, "Alpha Label.chm")
+   End Sub
+
+   Private Sub HelpContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpContentsToolStripMenuItem.Click
+       Help.ShowHelp(Me, "Alpha Label.chm", HelpNavigator.TableOfContents)
+   End Sub
+
+   Private Sub HelpIndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpIndexToolStripMenuItem.Click
+       Help.ShowHelpIndex(Me, "Alpha Label.chm")
    End Sub
 
    ''' <summary>

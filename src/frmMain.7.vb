@@ -1221,6 +1221,7 @@ Partial Public Class frmMain
 #End Region
 
     Private Sub LoadLabelTextToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadLabelTextToolStripMenuItem.Click
+        btnImportLabels_Click(sender, e)
     End Sub
 
     Private Sub PortLabelsTwelveWayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortLabelsTwelveWayToolStripMenuItem.Click
