@@ -524,6 +524,8 @@ Partial Public Class frmMain
 
 #Region " Print Preview "
     Private Sub PrintPreview()
+        ' The preview swaps in its own print controller; the printer's is put back afterwards.
+        Dim printerController As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
         ' Changes the settings for the cable label page if necessary
         Try
             ' Only these two keys print in portrait; every other name, including an unknown one,
@@ -557,6 +559,7 @@ Partial Public Class frmMain
             MessageBox.Show(sMessage, "Print Preview Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             nThisLabel = 0
+            PrintDocument1.PrintController = printerController
         End Try
     End Sub
 

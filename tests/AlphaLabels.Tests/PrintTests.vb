@@ -83,21 +83,11 @@ Public Class PrintTests
 
     <Fact>
     Sub ToolbarPrintWritesEveryPageToThePrinter()
-        Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
-        Dim f = OpenMain()
-        Try
-            f.RapidNetSubFloorBoxToolStripMenuItem.PerformClick()
-            f.txtNumericLast.Text = "700"
-            f.ToolStripButton3.PerformClick()
-        Finally
-            CloseMain(f)
-        End Try
-        Dim written As String = Nothing
-        Assert.True(WaitFor(Function()
-                                written = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Except(before).FirstOrDefault(), Nothing)
-                                Return written IsNot Nothing AndAlso PdfPages(written) > 0
-                            End Function, 60))
+        Dim written = NewPdf(Sub(f)
+                                 f.RapidNetSubFloorBoxToolStripMenuItem.PerformClick()
+                                 f.txtNumericLast.Text = "700"
+                                 f.ToolStripButton3.PerformClick()
+                             End Sub)
         ' RapidNetFloorBox holds 300 labels a page.
         Assert.Equal(3, PdfPages(written))
         ' Its first cell spans 22.9 to 84.9 hundredths of an inch across and 20 to 48 down, so
@@ -107,6 +97,39 @@ Public Class PrintTests
         Assert.InRange((CDbl(first.@xMin) + CDbl(first.@xMax)) / 2, 36.8, 40.8)
         Assert.InRange((CDbl(first.@yMin) + CDbl(first.@yMax)) / 2, 21.5, 27.5)
     End Sub
+
+    <Fact>
+    Sub PrintAfterPrintPreviewStillReachesThePrinter()
+        Dim written = NewPdf(Sub(f)
+                                 f.txtNumericLast.Text = "500"
+                                 Dim pages As Integer = 0
+                                 AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages += 1
+                                 WithModal(Sub() f.PrintPreviewToolStripMenuItem1.PerformClick(), Sub(m)
+                                                                                                     WaitFor(Function() pages = 3, 20)
+                                                                                                     m.Close()
+                                                                                                 End Sub)
+                                 f.ToolStripButton3.PerformClick()
+                             End Sub)
+        Assert.Equal(3, PdfPages(written))
+    End Sub
+
+    ''' <summary>Runs a job on the main form and returns the PDF that the printer stand-in writes for it.</summary>
+    Private Function NewPdf(ByVal job As Action(Of frmMain)) As String
+        Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
+        Dim f = OpenMain()
+        Try
+            job(f)
+        Finally
+            CloseMain(f)
+        End Try
+        Dim written As String = Nothing
+        Assert.True(WaitFor(Function()
+                                written = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Except(before).FirstOrDefault(), Nothing)
+                                Return written IsNot Nothing AndAlso PdfPages(written) > 0
+                            End Function, 60))
+        Return written
+    End Function
 
     Private Function PdfPages(ByVal file As String) As Integer
         Dim line = Run("pdfinfo", """" & file & """").Split(ChrW(10)).FirstOrDefault(Function(l) l.StartsWith("Pages:"))
