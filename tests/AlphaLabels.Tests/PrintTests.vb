@@ -116,7 +116,8 @@ Public Class PrintTests
     ''' <summary>Runs a job on the main form and returns the PDF that the printer stand-in writes for it.</summary>
     Private Function NewPdf(ByVal job As Action(Of frmMain)) As String
         Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
+        ' A new CUPS counts its jobs from 1 again and overwrites ~/PDF's old files, so go by write time.
+        Dim started = Date.UtcNow
         Dim f = OpenMain()
         Try
             job(f)
@@ -125,7 +126,7 @@ Public Class PrintTests
         End Try
         Dim written As String = Nothing
         Assert.True(WaitFor(Function()
-                                written = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Except(before).FirstOrDefault(), Nothing)
+                                written = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).FirstOrDefault(Function(p) IO.File.GetLastWriteTimeUtc(p) > started), Nothing)
                                 Return written IsNot Nothing AndAlso PdfPages(written) > 0
                             End Function, 60))
         Return written
