@@ -12,4 +12,4 @@ fi
 bash stubs/printer.sh
 dotnet build tests/AlphaLabels.Tests -v q -nologo
 out=tests/AlphaLabels.Tests/bin/Debug/net48
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$out/xunit.console.exe" "$out/AlphaLabels.Tests.dll" -noappdomain "$@"
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono "$out/xunit.console.exe" "$out/AlphaLabels.Tests.dll" -noappdomain "$@"
