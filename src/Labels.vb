@@ -22,12 +22,12 @@ Public Class Labels
     'array of text to print on label
     Default Public Property Item(ByVal Index As Integer) As String
         Get
-            ' Index must be from 0 to TotalLabels - 1, or ArrayList throws
+            ' Index must be from 0 to TotalLabels - 1, here and in Set, or ArrayList throws
             ' ArgumentOutOfRangeException.
             Return CStr(_Labels(Index))
         End Get
         Set(ByVal Value As String)
-            _Labels.Add(Value)
+            _Labels(Index) = Value
         End Set
     End Property
     'name of label type

@@ -81,7 +81,7 @@ Public Class clsLabelDefinitions
         LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, CInt(12.4 * AdjustVert), CInt(12.7 * AdjustVert)), 1, "CableLabelNarrow", New SizeF(12.4 * AdjustVert, 12.7 * AdjustVert), 7, 15, 21), "CableLabelNarrow")
 
         LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, 16 * AdjustVert, CInt(8.1 * AdjustVert)), 12, "STFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 22), "STFibrePanel")
-        LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, CInt(19.5 * AdjustVert), 11 * AdjustVert), 12, "SCDuplexFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 22), "SCDuplexFibrePanel")
+        LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, 16 * AdjustVert, CInt(8.1 * AdjustVert)), 12, "SCDuplexFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 22), "SCDuplexFibrePanel")
         LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, CInt(15.75 * AdjustVert), CInt(8.1 * AdjustVert)), 12, "SCSimplexFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 23), "SCSimplexFibrePanel")
         LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, 16 * AdjustVert, CInt(8.1 * AdjustVert)), 12, "MTRJFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 24), "MTRJFibrePanel")
         LabelDefinitions.Add(New clsLabelDetail(New Rectangle(0, 0, 16 * AdjustVert, CInt(8.1 * AdjustVert)), 12, "LCFibrePanel", New SizeF(207 * AdjustVert, CSng(8.1 * AdjustVert)), 20, 12, 25), "LCFibrePanel")

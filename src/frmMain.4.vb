@@ -385,6 +385,9 @@ Partial Public Class frmMain
                 ' the tab is selected while a box holds such text.
                 MessageBox.Show("Only numerical values can we used for this style of label.", "Label contents error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+            ElseIf ErrorProvider1.GetError(txtNumericFirst) <> "" Or ErrorProvider1.GetError(txtNumericLast) <> "" Then
+                ' A number over its limit keeps its error mark, and the labels from before stay.
+
             Else
 
                 ' CInt rounds a decimal entry to the nearest whole number, and a .5 goes to the
@@ -505,6 +508,9 @@ Partial Public Class frmMain
             If (Not IsNumeric(txtSimpleFirst.Text)) Or (Not IsNumeric(txtSimpleLast.Text)) Then
 
                 MessageBox.Show("Only numerical values can we used for this style of label.", "Label contents error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            ElseIf ErrorProvider1.GetError(txtSimpleFirst) <> "" Or ErrorProvider1.GetError(txtSimpleLast) <> "" Then
+                ' A number over its limit keeps its error mark, and the labels from before stay.
 
             Else
 
@@ -722,6 +728,9 @@ Partial Public Class frmMain
             If (Not IsNumeric(txtAdvancedFirstNum.Text)) Or (Not IsNumeric(txtAdvancedLastNum.Text)) Then
 
                 MessageBox.Show("Only numerical values can we used for this style of label.", "Label contents error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            ElseIf ErrorProvider1.GetError(txtAdvancedFirstNum) <> "" Or ErrorProvider1.GetError(txtAdvancedLastNum) <> "" Then
+                ' A number over its limit keeps its error mark, and the labels from before stay.
 
             Else
 

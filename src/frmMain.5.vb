@@ -48,6 +48,8 @@ Partial Public Class frmMain
        If (txtAltFirstNum.Text <> "") And (txtAltLastNum.Text <> "") And (cmbAltFirstSeq.Text <> "") And (cmbAltLastSeq.Text <> "") Then
            If IsNumeric(txtAltFirstNum.Text) = False Or IsNumeric(txtAltLastNum.Text) = False Then
                MessageBox.Show("Only numerical values can we used for this style of label.", "Label contents error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+           ElseIf ErrorProvider1.GetError(txtAltFirstNum) <> "" Or ErrorProvider1.GetError(txtAltLastNum) <> "" Then
+               ' A number over its limit keeps its error mark, and the labels from before stay.
            Else
                ' CInt rounds a fractional entry to the nearest integer, with halves going to the
                ' even number, so 2.5 becomes 2 and 3.5 becomes 4.
@@ -206,6 +208,8 @@ Partial Public Class frmMain
        If (txtCompFirstNum1.Text <> "") And (txtCompFirstNum2.Text <> "") And (txtCompFirstNum3.Text <> "") And (txtCompFirstNum4.Text <> "") And (txtCompLastNum1.Text <> "") And (txtCompLastNum2.Text <> "") And (txtCompLastNum3.Text <> "") And (txtCompLastNum4.Text <> "") Then
            If IsNumeric(txtCompFirstNum1.Text) = False Or IsNumeric(txtCompFirstNum2.Text) = False Or IsNumeric(txtCompFirstNum3.Text) = False Or IsNumeric(txtCompFirstNum4.Text) = False Or IsNumeric(txtCompLastNum1.Text) = False Or IsNumeric(txtCompLastNum2.Text) = False Or IsNumeric(txtCompLastNum3.Text) = False Or IsNumeric(txtCompLastNum4.Text) = False Then
                MessageBox.Show("Only numerical values can we used for this style of label.", "Label contents error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+           ElseIf ErrorProvider1.GetError(txtCompFirstNum1) <> "" Or ErrorProvider1.GetError(txtCompFirstNum2) <> "" Or ErrorProvider1.GetError(txtCompFirstNum3) <> "" Or ErrorProvider1.GetError(txtCompFirstNum4) <> "" Or ErrorProvider1.GetError(txtCompLastNum1) <> "" Or ErrorProvider1.GetError(txtCompLastNum2) <> "" Or ErrorProvider1.GetError(txtCompLastNum3) <> "" Or ErrorProvider1.GetError(txtCompLastNum4) <> "" Then
+               ' A number over its limit keeps its error mark, and the labels from before stay.
            Else
                ' The arguments are the four first values interleaved with the three delimiters,
                ' then the four last values. Swapping any pair changes the generated range.
@@ -410,6 +414,8 @@ Partial Public Class frmMain
            End If
        Catch ex As Exception
        End Try
+       ' A job cancelled partway leaves nThisLabel where it stopped; each job starts at the first label.
+       nThisLabel = 0
        PrintDocument1.Print()
    End Sub
 
@@ -504,6 +510,8 @@ Partial Public Class frmMain
            End If
        Catch ex As Exception
        End Try
+       ' A job cancelled partway leaves nThisLabel where it stopped; each job starts at the first label.
+       nThisLabel = 0
        PrintDocument1.Print()
    End Sub
 

@@ -576,6 +576,7 @@ Partial Public Class frmMain
         ' Only the text at the current index nThisLabel is measured, against the font in
         ' Labels.Font.
         Dim textSize As SizeF = Measure.MeasureString(myLabels(nThisLabel), Labels.Font)
+        Measure.Dispose()
         ' A warning only; the menu selection still goes ahead. Exceeding either width or height
         ' alone is enough to trigger it.
         If textSize.Width > LabelRec.Width Or textSize.Height > LabelRec.Height Then
@@ -594,6 +595,7 @@ Partial Public Class frmMain
         Measure.PageScale = 0.01F
         Debug.WriteLine(myLabels.Name)
         Dim textSize As SizeF = Measure.MeasureString(myLabels(nThisLabel), Labels.Font)
+        Measure.Dispose()
         ' The same measurement as CheckFit. A True result is what makes the print routines cancel
         ' the job.
         If textSize.Width > LabelRec.Width Or textSize.Height > LabelRec.Height Then
@@ -608,6 +610,8 @@ Partial Public Class frmMain
         ' A small 6-point italic tag at (4, 4) in page units marks which label type the sheet is
         ' for.
         graph.DrawString(myLabels.Name, fnt, brsh, 4, 4)
+        fnt.Dispose()
+        brsh.Dispose()
 
     End Sub
 
@@ -617,6 +621,8 @@ Partial Public Class frmMain
         ' Prints the page orientation next to the name, so each sheet shows whether it was laid
         ' out landscape or portrait.
         e.Graphics.DrawString("Landscpae = " & e.PageSettings.Landscape.ToString & " - " & myLabels.Name, fnt, brsh, 4, 4)
+        fnt.Dispose()
+        brsh.Dispose()
 
     End Sub
 
@@ -638,6 +644,8 @@ Partial Public Class frmMain
             Else
                 PrintDocument1.DefaultPageSettings.Landscape = True
             End If
+            ' Each job starts at the first label, whatever an earlier job left in nThisLabel.
+            nThisLabel = 0
             PrintDocument1.Print()
             ' A title is logged only after its Print call returns, so the text box lists the jobs
             ' that were sent.
@@ -748,9 +756,11 @@ Partial Public Class frmMain
                     nBarcodeX_Current = CInt(LeftMargin + labelSize.Width * nLabelsDrawn)          ' Horizontal Positin for the barcode
 
                     ' Creates the Cell/Label with a black border and a white background
-                    e.Graphics.FillRectangle(New SolidBrush(Labels.BackgroundColour), nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
+                    Using BGBrsh As New SolidBrush(Labels.BackgroundColour)
+                        e.Graphics.FillRectangle(BGBrsh, nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
+                    End Using
                     ' Every cell gets a black outline whatever the background colour.
-                    e.Graphics.DrawRectangle(New Pen(Color.Black), nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
+                    e.Graphics.DrawRectangle(Pens.Black, nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
 
                     ' Measures the Size of the string for this particular printer
                     textSize = e.Graphics.MeasureString(myLabels.Item(nThisLabel), Labels.Font)
@@ -779,10 +789,12 @@ Partial Public Class frmMain
 
                 Loop Until CurrentRow = oLabelDetail.RowsPerPage Or nThisLabel = myLabels.TotalLabels
             Catch ex As Exception
-                ' The exception is shown and the page still ends normally, with HasMorePages
-                ' decided below from how far nThisLabel got.
+                ' The exception is shown and the whole job is cancelled, as for text that is too
+                ' big, so the same failure is not met again on page after page.
                 MessageBox.Show(ex.ToString())
+                e.Cancel = True
             End Try
+            Brsh.Dispose()
 
             CurrentRow = 0
 

@@ -80,7 +80,9 @@ Partial Public Class frmMain
                 nTop = CInt(MyTopMargin + (labelSize.Height * nRow))
                 nLabelLeft = CInt(MyLeftMargin + (labelSize.Width * nCol))
 
-                .FillRectangle(New SolidBrush(Labels.BackgroundColour), nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+                Using bgBrush As New SolidBrush(Labels.BackgroundColour)
+                    .FillRectangle(bgBrush, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+                End Using
 
                 .DrawRectangle(System.Drawing.Pens.Black, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
 
@@ -258,18 +260,20 @@ Partial Public Class frmMain
                 nTop = y + (labelSize.Height * nRow)
                 nLabelLeft = x + (labelSize.Width * nCol)
 
-                ' fill in rectangle with the required colour
-                .FillRectangle(New SolidBrush(LabelColour), nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+                Using fillBrush As New SolidBrush(LabelColour), textBrush As New SolidBrush(FontColour)
+                    ' fill in rectangle with the required colour
+                    .FillRectangle(fillBrush, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
 
-                ' draw box around the area to be filled
-                .DrawRectangle(Pens.Black, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
+                    ' draw box around the area to be filled
+                    .DrawRectangle(Pens.Black, nLabelLeft, nTop, labelSize.Width, labelSize.Height)
 
-                ' draw the text
-                .DrawString(myLabels.Item(nThisLabel), _
-                            Labels.Font, _
-                            New SolidBrush(FontColour), _
-                            CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
-                            CSng(nTop + (labelSize.Height / 2) - StringHeight))
+                    ' draw the text
+                    .DrawString(myLabels.Item(nThisLabel), _
+                                Labels.Font, _
+                                textBrush, _
+                                CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
+                                CSng(nTop + (labelSize.Height / 2) - StringHeight))
+                End Using
             End With
             nCol += 1
             nThisLabel += 1
@@ -1022,11 +1026,11 @@ Partial Public Class frmMain
             ' "images\3.jpg" under the start-up folder.
             pictboxProduct.Image = Image.FromFile(System.IO.Path.Combine(strPath, "images", nImageIndex & ".jpg"))
 
-            ' Any failure above, such as a missing image file, is swallowed and
-            ' NumberOfPrintedPages is skipped.
-            NumberOfPrintedPages()
         Catch ex As Exception
+            ' A missing or unreadable picture leaves the box empty rather than showing the last type's.
+            pictboxProduct.Image = Nothing
         End Try
+        NumberOfPrintedPages()
     End Sub
 #Region "Common Dialog"
 

@@ -58,6 +58,39 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Sub PrintAfterAJobCancelledPartwayStartsAtTheFirstLabel()
+        Dim f = OpenMain()
+        Try
+            f.myLabels.Clear()
+            For i = 1 To 240
+                f.myLabels.add("a")
+            Next
+            f.myLabels.add(New String("W"c, 20))
+            Dim pages As Integer = 0
+            AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages += 1
+            f.PrintDocument1.PrintController = New PreviewPrintController
+            Dim message = WithModal(Sub() f.ToolStripButton3.PerformClick(), Sub(m) Press(m, "OK"))
+            Assert.StartsWith("Printing Error", message)
+            Assert.Equal(2, pages)
+            f.myLabels.RemoveAt(240)
+            pages = 0
+            f.ToolStripButton3.PerformClick()
+            Assert.Equal(1, pages)
+            Assert.Equal(0, f.nThisLabel)
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub EveryLabelTypesCellFitsItsStrip()
+        For Each detail As clsLabelDetail In New clsLabelDefinitions().LabelDefinitions
+            ' A cell's sides are the catalogue's rounded to whole units, so it is held against the rounded strip.
+            Assert.True(detail.Size.Width <= Math.Round(detail.StripSize.Width) AndAlso detail.Size.Height <= Math.Round(detail.StripSize.Height), detail.LabelTitle)
+        Next
+    End Sub
+
+    <Fact>
     Sub PrintPreviewFromToolbarAndFileMenuShowsEveryPage()
         Dim f = OpenMain()
         Try

@@ -54,6 +54,32 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Sub AssigningALabelReplacesItInPlace()
+        Labels.GenerateLabels(1, 3, False)
+        list(1) = "X"
+        Assert.Equal({"1", "X", "3"}, Run())
+    End Sub
+
+    <Fact>
+    Sub NumberOverItsLimitLeavesEveryTabsRunAsItWas()
+        Dim f = OpenMain()
+        Try
+            Dim lastBoxes = {f.txtNumericLast, f.txtSimpleLast, f.txtAdvancedLastNum, f.txtAltLastNum, f.txtCompLastNum1}
+            For page = 0 To 4
+                f.TabControl1.SelectedIndex = page
+                Dim before = Listed(f.lstComplete)
+                Assert.NotEmpty(before)
+                lastBoxes(page).Text = "99999999999"
+                f.TabControl1.SelectedIndex = 5
+                f.TabControl1.SelectedIndex = page
+                Assert.Equal(before, Listed(f.lstComplete))
+            Next
+        Finally
+            CloseMain(f)
+        End Try
+    End Sub
+
+    <Fact>
     Sub EveryNumberBoxFlagsTextAndValuesOverItsLimit()
         Dim f = OpenMain()
         Try
