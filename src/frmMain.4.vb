@@ -218,6 +218,14 @@ Partial Public Class frmMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' Every job starts at the first label, whatever an earlier job, cancelled partway, left in
+    ''' nThisLabel.
+    ''' </summary>
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        nThisLabel = 0
+    End Sub
+
     #Region "Tab page generation and refreshing"
 
     '*******************************************************************************************************************************

@@ -414,8 +414,6 @@ Partial Public Class frmMain
            End If
        Catch ex As Exception
        End Try
-       ' A job cancelled partway leaves nThisLabel where it stopped; each job starts at the first label.
-       nThisLabel = 0
        PrintDocument1.Print()
    End Sub
 
@@ -510,8 +508,6 @@ Partial Public Class frmMain
            End If
        Catch ex As Exception
        End Try
-       ' A job cancelled partway leaves nThisLabel where it stopped; each job starts at the first label.
-       nThisLabel = 0
        PrintDocument1.Print()
    End Sub
 

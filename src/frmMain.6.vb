@@ -644,8 +644,6 @@ Partial Public Class frmMain
             Else
                 PrintDocument1.DefaultPageSettings.Landscape = True
             End If
-            ' Each job starts at the first label, whatever an earlier job left in nThisLabel.
-            nThisLabel = 0
             PrintDocument1.Print()
             ' A title is logged only after its Print call returns, so the text box lists the jobs
             ' that were sent.
