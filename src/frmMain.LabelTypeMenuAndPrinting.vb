@@ -142,10 +142,10 @@ Partial Public Class frmMain
         LoadImage()
     End Sub
 
-    Private Sub AlphaSnapToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaSnapToolStripMenuItem1.Click
+    Private Sub AlphaSnapOutletToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaSnapOutletToolStripMenuItem.Click
         SwitchAllLabelsOff()
         ' Switch On the Specific Menu Item
-        AlphaSnapToolStripMenuItem1.Checked = True
+        AlphaSnapOutletToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
         LabelType = CType(Labels.LabelDefinitions("AlphaSnapOutlet"), clsLabelDetail)
@@ -172,10 +172,10 @@ Partial Public Class frmMain
         LoadImage()
     End Sub
 
-    Private Sub MegabandToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MegabandToolStripMenuItem1.Click
+    Private Sub MegabandOutletToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MegabandOutletToolStripMenuItem.Click
         SwitchAllLabelsOff()
         ' Switch On the Specific Menu Item
-        MegabandToolStripMenuItem1.Checked = True
+        MegabandOutletToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
         LabelType = CType(Labels.LabelDefinitions("MegabandOutlet"), clsLabelDetail)
@@ -232,10 +232,10 @@ Partial Public Class frmMain
         LoadImage()
     End Sub
 
-    Private Sub CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CToolStripMenuItem.Click
+    Private Sub Vertical6CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Vertical6CToolStripMenuItem.Click
         SwitchAllLabelsOff()
         ' Switch On the Specific Menu Item
-        CToolStripMenuItem.Checked = True
+        Vertical6CToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
         LabelType = CType(Labels.LabelDefinitions("Vertical6COutlet"), clsLabelDetail)
@@ -386,10 +386,10 @@ Partial Public Class frmMain
         LoadImage()
     End Sub
 
-    Private Sub WayLanlockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WayLanlockToolStripMenuItem.Click
+    Private Sub LanLock3WayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanLock3WayToolStripMenuItem.Click
         SwitchAllLabelsOff()
         ' Switch On the Specific Menu Item
-        WayLanlockToolStripMenuItem.Checked = True
+        LanLock3WayToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
         LabelType = CType(Labels.LabelDefinitions("LanLock3WayMisc"), clsLabelDetail)
@@ -401,10 +401,10 @@ Partial Public Class frmMain
         LoadImage()
     End Sub
 
-    Private Sub WayLanlockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WayLanlockToolStripMenuItem1.Click
+    Private Sub LanLock6WayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanLock6WayToolStripMenuItem.Click
         SwitchAllLabelsOff()
 
-        WayLanlockToolStripMenuItem1.Checked = True
+        LanLock6WayToolStripMenuItem.Checked = True
 
         LabelType = CType(Labels.LabelDefinitions("LanLock6WayMisc"), clsLabelDetail)
         ' Populate the Labels object
@@ -647,7 +647,7 @@ Partial Public Class frmMain
             PrintDocument1.Print()
             ' A title is logged only after its Print call returns, so the text box lists the jobs
             ' that were sent.
-            TextBox1.Text &= oLabel.LabelTitle & vbCrLf
+            txtPrintedLabelTypes.Text &= oLabel.LabelTitle & vbCrLf
 
         Next
     End Sub

@@ -14,7 +14,7 @@ Private Sub InitializeComponent()
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.tabNumeric = New System.Windows.Forms.TabPage
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.txtPrintedLabelTypes = New System.Windows.Forms.TextBox
         Me.txtNumericLast = New System.Windows.Forms.TextBox
         Me.txtNumericFirst = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
@@ -97,8 +97,8 @@ Private Sub InitializeComponent()
         Me.Label11 = New System.Windows.Forms.Label
         Me.Label12 = New System.Windows.Forms.Label
         Me.tabFreeText = New System.Windows.Forms.TabPage
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnMoveLabelDown = New System.Windows.Forms.Button
+        Me.btnMoveLabelUp = New System.Windows.Forms.Button
         Me.btnSaveLabels = New System.Windows.Forms.Button
         Me.btnImportLabels = New System.Windows.Forms.Button
         Me.btnClearLabel = New System.Windows.Forms.Button
@@ -111,7 +111,7 @@ Private Sub InitializeComponent()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
         Me.FontDialog1 = New System.Windows.Forms.FontDialog
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrSplash = New System.Windows.Forms.Timer(Me.components)
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -146,7 +146,7 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator30 = New System.Windows.Forms.ToolStripSeparator
         Me.PortLabelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SingleLabelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator31 = New System.Windows.Forms.ToolStripSeparator
         Me.PortLabelsTwelveWayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator
         Me.UnshieldedEcoPanelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -158,14 +158,14 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator21 = New System.Windows.Forms.ToolStripSeparator
         Me.LanSlideToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IDPanelMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AlphaSnapToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.AlphaSnapOutletToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OutletsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TripleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EasyclipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MegabandToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MegabandOutletToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WindowsillToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator24 = New System.Windows.Forms.ToolStripSeparator
-        Me.CToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Vertical6CToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Angled6CToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator25 = New System.Windows.Forms.ToolStripSeparator
         Me.TwinAngledLegrandMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -177,10 +177,10 @@ Private Sub InitializeComponent()
         Me.SubFloorBox16PortToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SubFloorBox24PortToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator
-        Me.WayLanlockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.WayLanlockToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanLock3WayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.LanLock6WayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InterlockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HomeNetwroksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HomeNetworksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SwingFrameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SwingFrameSingleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
@@ -191,14 +191,14 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton
-        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton
+        Me.ExitToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.OpenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.PrintPreviewToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.FontToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.BackgroundColourToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ForegroundColourToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.LoadLabelTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveLabelTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -231,14 +231,14 @@ Private Sub InitializeComponent()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.ToolStripSeparator23 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton10 = New System.Windows.Forms.ToolStripComboBox
-        Me.ToolStripButton11 = New System.Windows.Forms.ToolStripComboBox
+        Me.FontFamilyToolStripComboBox = New System.Windows.Forms.ToolStripComboBox
+        Me.FontSizeToolStripComboBox = New System.Windows.Forms.ToolStripComboBox
         Me.ToolStripSeparator29 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripButtonBold = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonItalic = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonUnderline = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator27 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton
+        Me.EvenForegroundColourToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonOpen = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonSave = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButtonExit = New System.Windows.Forms.ToolStripButton
@@ -251,8 +251,8 @@ Private Sub InitializeComponent()
         Me.lstComplete = New System.Windows.Forms.ListBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.pictboxProduct = New System.Windows.Forms.PictureBox
-        Me.Label13 = New System.Windows.Forms.Label
-        Me.Label14 = New System.Windows.Forms.Label
+        Me.lblTotalLabels = New System.Windows.Forms.Label
+        Me.lblTotalPages = New System.Windows.Forms.Label
         Me.imglstProducts = New System.Windows.Forms.ImageList(Me.components)
         Me.TabControl1.SuspendLayout()
         Me.tabNumeric.SuspendLayout()
@@ -299,7 +299,7 @@ Private Sub InitializeComponent()
         '
         'tabNumeric
         '
-        Me.tabNumeric.Controls.Add(Me.TextBox1)
+        Me.tabNumeric.Controls.Add(Me.txtPrintedLabelTypes)
         Me.tabNumeric.Controls.Add(Me.txtNumericLast)
         Me.tabNumeric.Controls.Add(Me.txtNumericFirst)
         Me.tabNumeric.Controls.Add(Me.Label4)
@@ -315,15 +315,15 @@ Private Sub InitializeComponent()
         Me.tabNumeric.Text = "Numeric Only"
         Me.tabNumeric.ToolTipText = "1,2,3,4,..."
         '
-        'TextBox1
+        'txtPrintedLabelTypes
         '
-        Me.TextBox1.Location = New System.Drawing.Point(350, 13)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.TextBox1.Size = New System.Drawing.Size(198, 87)
-        Me.TextBox1.TabIndex = 15
-        Me.TextBox1.Visible = False
+        Me.txtPrintedLabelTypes.Location = New System.Drawing.Point(350, 13)
+        Me.txtPrintedLabelTypes.Multiline = True
+        Me.txtPrintedLabelTypes.Name = "txtPrintedLabelTypes"
+        Me.txtPrintedLabelTypes.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtPrintedLabelTypes.Size = New System.Drawing.Size(198, 87)
+        Me.txtPrintedLabelTypes.TabIndex = 15
+        Me.txtPrintedLabelTypes.Visible = False
         '
         'txtNumericLast
         '
@@ -1212,8 +1212,8 @@ Private Sub InitializeComponent()
         '
         'tabFreeText
         '
-        Me.tabFreeText.Controls.Add(Me.Button2)
-        Me.tabFreeText.Controls.Add(Me.Button1)
+        Me.tabFreeText.Controls.Add(Me.btnMoveLabelDown)
+        Me.tabFreeText.Controls.Add(Me.btnMoveLabelUp)
         Me.tabFreeText.Controls.Add(Me.btnSaveLabels)
         Me.tabFreeText.Controls.Add(Me.btnImportLabels)
         Me.tabFreeText.Controls.Add(Me.btnClearLabel)
@@ -1231,27 +1231,27 @@ Private Sub InitializeComponent()
         Me.tabFreeText.TabIndex = 5
         Me.tabFreeText.Text = "Free Text"
         '
-        'Button2
+        'btnMoveLabelDown
         '
-        Me.HelpProvider1.SetHelpKeyword(Me.Button2, "html\hs84.htm")
-        Me.HelpProvider1.SetHelpNavigator(Me.Button2, System.Windows.Forms.HelpNavigator.Topic)
-        Me.Button2.Location = New System.Drawing.Point(522, 52)
-        Me.Button2.Name = "Button2"
-        Me.HelpProvider1.SetShowHelp(Me.Button2, True)
-        Me.Button2.Size = New System.Drawing.Size(37, 23)
-        Me.Button2.TabIndex = 8
-        Me.Button2.Text = "Dn"
+        Me.HelpProvider1.SetHelpKeyword(Me.btnMoveLabelDown, "html\hs84.htm")
+        Me.HelpProvider1.SetHelpNavigator(Me.btnMoveLabelDown, System.Windows.Forms.HelpNavigator.Topic)
+        Me.btnMoveLabelDown.Location = New System.Drawing.Point(522, 52)
+        Me.btnMoveLabelDown.Name = "btnMoveLabelDown"
+        Me.HelpProvider1.SetShowHelp(Me.btnMoveLabelDown, True)
+        Me.btnMoveLabelDown.Size = New System.Drawing.Size(37, 23)
+        Me.btnMoveLabelDown.TabIndex = 8
+        Me.btnMoveLabelDown.Text = "Dn"
         '
-        'Button1
+        'btnMoveLabelUp
         '
-        Me.HelpProvider1.SetHelpKeyword(Me.Button1, "html\hs84.htm")
-        Me.HelpProvider1.SetHelpNavigator(Me.Button1, System.Windows.Forms.HelpNavigator.Topic)
-        Me.Button1.Location = New System.Drawing.Point(522, 20)
-        Me.Button1.Name = "Button1"
-        Me.HelpProvider1.SetShowHelp(Me.Button1, True)
-        Me.Button1.Size = New System.Drawing.Size(37, 23)
-        Me.Button1.TabIndex = 7
-        Me.Button1.Text = "Up"
+        Me.HelpProvider1.SetHelpKeyword(Me.btnMoveLabelUp, "html\hs84.htm")
+        Me.HelpProvider1.SetHelpNavigator(Me.btnMoveLabelUp, System.Windows.Forms.HelpNavigator.Topic)
+        Me.btnMoveLabelUp.Location = New System.Drawing.Point(522, 20)
+        Me.btnMoveLabelUp.Name = "btnMoveLabelUp"
+        Me.HelpProvider1.SetShowHelp(Me.btnMoveLabelUp, True)
+        Me.btnMoveLabelUp.Size = New System.Drawing.Size(37, 23)
+        Me.btnMoveLabelUp.TabIndex = 7
+        Me.btnMoveLabelUp.Text = "Up"
         '
         'btnSaveLabels
         '
@@ -1354,9 +1354,9 @@ Private Sub InitializeComponent()
         Me.ImageList1.Images.SetKeyName(6, "")
         Me.ImageList1.Images.SetKeyName(7, "")
         '
-        'Timer1
+        'tmrSplash
         '
-        Me.Timer1.Interval = 1000
+        Me.tmrSplash.Interval = 1000
         '
         'ToolStripSeparator1
         '
@@ -1530,7 +1530,7 @@ Private Sub InitializeComponent()
         '
         'RapidNetPanelToolStripMenuItem
         '
-        Me.RapidNetPanelToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PortLabelFourPortToolStripMenuItem, Me.SingleLabelFourPortToolStripMenuItem, Me.ToolStripSeparator30, Me.PortLabelToolStripMenuItem, Me.SingleLabelsToolStripMenuItem, Me.ToolStripMenuItem1, Me.PortLabelsTwelveWayToolStripMenuItem})
+        Me.RapidNetPanelToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PortLabelFourPortToolStripMenuItem, Me.SingleLabelFourPortToolStripMenuItem, Me.ToolStripSeparator30, Me.PortLabelToolStripMenuItem, Me.SingleLabelsToolStripMenuItem, Me.ToolStripSeparator31, Me.PortLabelsTwelveWayToolStripMenuItem})
         Me.RapidNetPanelToolStripMenuItem.Name = "RapidNetPanelToolStripMenuItem"
         Me.RapidNetPanelToolStripMenuItem.Size = New System.Drawing.Size(249, 22)
         Me.RapidNetPanelToolStripMenuItem.Text = "RapidNet"
@@ -1564,10 +1564,10 @@ Private Sub InitializeComponent()
         Me.SingleLabelsToolStripMenuItem.Size = New System.Drawing.Size(206, 22)
         Me.SingleLabelsToolStripMenuItem.Text = "Single Labels - Six Way"
         '
-        'ToolStripMenuItem1
+        'ToolStripSeparator31
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(203, 6)
+        Me.ToolStripSeparator31.Name = "ToolStripSeparator31"
+        Me.ToolStripSeparator31.Size = New System.Drawing.Size(203, 6)
         '
         'PortLabelsTwelveWayToolStripMenuItem
         '
@@ -1632,15 +1632,15 @@ Private Sub InitializeComponent()
         Me.IDPanelMenuToolStripMenuItem.Size = New System.Drawing.Size(249, 22)
         Me.IDPanelMenuToolStripMenuItem.Text = "ID Patch Panel"
         '
-        'AlphaSnapToolStripMenuItem1
+        'AlphaSnapOutletToolStripMenuItem
         '
-        Me.AlphaSnapToolStripMenuItem1.Name = "AlphaSnapToolStripMenuItem1"
-        Me.AlphaSnapToolStripMenuItem1.Size = New System.Drawing.Size(198, 22)
-        Me.AlphaSnapToolStripMenuItem1.Text = "Alpha Snap"
+        Me.AlphaSnapOutletToolStripMenuItem.Name = "AlphaSnapOutletToolStripMenuItem"
+        Me.AlphaSnapOutletToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
+        Me.AlphaSnapOutletToolStripMenuItem.Text = "Alpha Snap"
         '
         'OutletsToolStripMenuItem
         '
-        Me.OutletsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlphaSnapToolStripMenuItem1, Me.TripleToolStripMenuItem, Me.EasyclipToolStripMenuItem, Me.MegabandToolStripMenuItem1, Me.WindowsillToolStripMenuItem, Me.ToolStripSeparator24, Me.CToolStripMenuItem, Me.Angled6CToolStripMenuItem, Me.ToolStripSeparator25, Me.TwinAngledLegrandMenuItem, Me.ToolStripSeparator26, Me.RapidNetPodToolStripMenuItem, Me.RapidNetSubFloorBoxToolStripMenuItem})
+        Me.OutletsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AlphaSnapOutletToolStripMenuItem, Me.TripleToolStripMenuItem, Me.EasyclipToolStripMenuItem, Me.MegabandOutletToolStripMenuItem, Me.WindowsillToolStripMenuItem, Me.ToolStripSeparator24, Me.Vertical6CToolStripMenuItem, Me.Angled6CToolStripMenuItem, Me.ToolStripSeparator25, Me.TwinAngledLegrandMenuItem, Me.ToolStripSeparator26, Me.RapidNetPodToolStripMenuItem, Me.RapidNetSubFloorBoxToolStripMenuItem})
         Me.OutletsToolStripMenuItem.Name = "OutletsToolStripMenuItem"
         Me.OutletsToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.OutletsToolStripMenuItem.Text = "Outlets"
@@ -1657,11 +1657,11 @@ Private Sub InitializeComponent()
         Me.EasyclipToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
         Me.EasyclipToolStripMenuItem.Text = "Easyclip"
         '
-        'MegabandToolStripMenuItem1
+        'MegabandOutletToolStripMenuItem
         '
-        Me.MegabandToolStripMenuItem1.Name = "MegabandToolStripMenuItem1"
-        Me.MegabandToolStripMenuItem1.Size = New System.Drawing.Size(198, 22)
-        Me.MegabandToolStripMenuItem1.Text = "Megaband"
+        Me.MegabandOutletToolStripMenuItem.Name = "MegabandOutletToolStripMenuItem"
+        Me.MegabandOutletToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
+        Me.MegabandOutletToolStripMenuItem.Text = "Megaband"
         '
         'WindowsillToolStripMenuItem
         '
@@ -1674,11 +1674,11 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator24.Name = "ToolStripSeparator24"
         Me.ToolStripSeparator24.Size = New System.Drawing.Size(195, 6)
         '
-        'CToolStripMenuItem
+        'Vertical6CToolStripMenuItem
         '
-        Me.CToolStripMenuItem.Name = "CToolStripMenuItem"
-        Me.CToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
-        Me.CToolStripMenuItem.Text = "6C"
+        Me.Vertical6CToolStripMenuItem.Name = "Vertical6CToolStripMenuItem"
+        Me.Vertical6CToolStripMenuItem.Size = New System.Drawing.Size(198, 22)
+        Me.Vertical6CToolStripMenuItem.Text = "6C"
         '
         'Angled6CToolStripMenuItem
         '
@@ -1710,7 +1710,7 @@ Private Sub InitializeComponent()
         '
         'MiscellaneousToolStripMenuItem
         '
-        Me.MiscellaneousToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SubFloorBox8PortToolStripMenuItem, Me.SubFloorBox12PortToolStripMenuItem, Me.SubFloorBox16PortToolStripMenuItem, Me.SubFloorBox24PortToolStripMenuItem, Me.ToolStripSeparator11, Me.WayLanlockToolStripMenuItem, Me.WayLanlockToolStripMenuItem1, Me.InterlockToolStripMenuItem})
+        Me.MiscellaneousToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SubFloorBox8PortToolStripMenuItem, Me.SubFloorBox12PortToolStripMenuItem, Me.SubFloorBox16PortToolStripMenuItem, Me.SubFloorBox24PortToolStripMenuItem, Me.ToolStripSeparator11, Me.LanLock3WayToolStripMenuItem, Me.LanLock6WayToolStripMenuItem, Me.InterlockToolStripMenuItem})
         Me.MiscellaneousToolStripMenuItem.Name = "MiscellaneousToolStripMenuItem"
         Me.MiscellaneousToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.MiscellaneousToolStripMenuItem.Text = "Miscellaneous"
@@ -1744,19 +1744,19 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator11.Name = "ToolStripSeparator11"
         Me.ToolStripSeparator11.Size = New System.Drawing.Size(189, 6)
         '
-        'WayLanlockToolStripMenuItem
+        'LanLock3WayToolStripMenuItem
         '
-        Me.WayLanlockToolStripMenuItem.Name = "WayLanlockToolStripMenuItem"
-        Me.WayLanlockToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
-        Me.WayLanlockToolStripMenuItem.Text = "3 way Lanlock"
-        Me.WayLanlockToolStripMenuItem.Visible = False
+        Me.LanLock3WayToolStripMenuItem.Name = "LanLock3WayToolStripMenuItem"
+        Me.LanLock3WayToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.LanLock3WayToolStripMenuItem.Text = "3 way Lanlock"
+        Me.LanLock3WayToolStripMenuItem.Visible = False
         '
-        'WayLanlockToolStripMenuItem1
+        'LanLock6WayToolStripMenuItem
         '
-        Me.WayLanlockToolStripMenuItem1.Name = "WayLanlockToolStripMenuItem1"
-        Me.WayLanlockToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
-        Me.WayLanlockToolStripMenuItem1.Text = "6 way Lanlock"
-        Me.WayLanlockToolStripMenuItem1.Visible = False
+        Me.LanLock6WayToolStripMenuItem.Name = "LanLock6WayToolStripMenuItem"
+        Me.LanLock6WayToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
+        Me.LanLock6WayToolStripMenuItem.Text = "6 way Lanlock"
+        Me.LanLock6WayToolStripMenuItem.Visible = False
         '
         'InterlockToolStripMenuItem
         '
@@ -1764,12 +1764,12 @@ Private Sub InitializeComponent()
         Me.InterlockToolStripMenuItem.Size = New System.Drawing.Size(192, 22)
         Me.InterlockToolStripMenuItem.Text = "Interlock"
         '
-        'HomeNetwroksToolStripMenuItem
+        'HomeNetworksToolStripMenuItem
         '
-        Me.HomeNetwroksToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SwingFrameToolStripMenuItem, Me.SwingFrameSingleToolStripMenuItem})
-        Me.HomeNetwroksToolStripMenuItem.Name = "HomeNetwroksToolStripMenuItem"
-        Me.HomeNetwroksToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
-        Me.HomeNetwroksToolStripMenuItem.Text = "Home Networks"
+        Me.HomeNetworksToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SwingFrameToolStripMenuItem, Me.SwingFrameSingleToolStripMenuItem})
+        Me.HomeNetworksToolStripMenuItem.Name = "HomeNetworksToolStripMenuItem"
+        Me.HomeNetworksToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
+        Me.HomeNetworksToolStripMenuItem.Text = "Home Networks"
         '
         'SwingFrameToolStripMenuItem
         '
@@ -1826,85 +1826,85 @@ Private Sub InitializeComponent()
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'ToolStripButton8
+        'ExitToolStripButton
         '
-        Me.ToolStripButton8.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton8.Image = My.Resources.Resource1._Exit
-        Me.ToolStripButton8.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton8.Name = "ToolStripButton8"
-        Me.ToolStripButton8.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton8.Text = "ToolStripButton8"
-        Me.ToolStripButton8.ToolTipText = "Exit Alpha Label"
+        Me.ExitToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ExitToolStripButton.Image = My.Resources.Resource1._Exit
+        Me.ExitToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ExitToolStripButton.Name = "ExitToolStripButton"
+        Me.ExitToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.ExitToolStripButton.Text = "ToolStripButton8"
+        Me.ExitToolStripButton.ToolTipText = "Exit Alpha Label"
         '
-        'ToolStripButton1
+        'OpenToolStripButton
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = My.Resources.Resource1.Open
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton1.Tag = "0"
-        Me.ToolStripButton1.Text = "Open"
+        Me.OpenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.OpenToolStripButton.Image = My.Resources.Resource1.Open
+        Me.OpenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.OpenToolStripButton.Name = "OpenToolStripButton"
+        Me.OpenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.OpenToolStripButton.Tag = "0"
+        Me.OpenToolStripButton.Text = "Open"
         '
-        'ToolStripButton2
+        'SaveToolStripButton
         '
-        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton2.Image = My.Resources.Resource1.Save
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton2.Tag = "1"
-        Me.ToolStripButton2.Text = "Save"
+        Me.SaveToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.SaveToolStripButton.Image = My.Resources.Resource1.Save
+        Me.SaveToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SaveToolStripButton.Name = "SaveToolStripButton"
+        Me.SaveToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.SaveToolStripButton.Tag = "1"
+        Me.SaveToolStripButton.Text = "Save"
         '
-        'ToolStripButton3
+        'PrintToolStripButton
         '
-        Me.ToolStripButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton3.Image = My.Resources.Resource1.Printer
-        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton3.Tag = "2"
-        Me.ToolStripButton3.Text = "Print"
+        Me.PrintToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PrintToolStripButton.Image = My.Resources.Resource1.Printer
+        Me.PrintToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PrintToolStripButton.Name = "PrintToolStripButton"
+        Me.PrintToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.PrintToolStripButton.Tag = "2"
+        Me.PrintToolStripButton.Text = "Print"
         '
-        'ToolStripButton4
+        'PrintPreviewToolStripButton
         '
-        Me.ToolStripButton4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton4.Image = My.Resources.Resource1.Print_Preview
-        Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton4.Name = "ToolStripButton4"
-        Me.ToolStripButton4.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton4.Tag = "3"
-        Me.ToolStripButton4.Text = "Print Preview"
+        Me.PrintPreviewToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PrintPreviewToolStripButton.Image = My.Resources.Resource1.Print_Preview
+        Me.PrintPreviewToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PrintPreviewToolStripButton.Name = "PrintPreviewToolStripButton"
+        Me.PrintPreviewToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.PrintPreviewToolStripButton.Tag = "3"
+        Me.PrintPreviewToolStripButton.Text = "Print Preview"
         '
-        'ToolStripButton5
+        'FontToolStripButton
         '
-        Me.ToolStripButton5.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton5.Image = My.Resources.Resource1.Font
-        Me.ToolStripButton5.ImageTransparentColor = System.Drawing.Color.White
-        Me.ToolStripButton5.Name = "ToolStripButton5"
-        Me.ToolStripButton5.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton5.Tag = "6"
-        Me.ToolStripButton5.Text = "Set Font"
+        Me.FontToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.FontToolStripButton.Image = My.Resources.Resource1.Font
+        Me.FontToolStripButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.FontToolStripButton.Name = "FontToolStripButton"
+        Me.FontToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.FontToolStripButton.Tag = "6"
+        Me.FontToolStripButton.Text = "Set Font"
         '
-        'ToolStripButton6
+        'BackgroundColourToolStripButton
         '
-        Me.ToolStripButton6.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton6.Image = My.Resources.Resource1.background
-        Me.ToolStripButton6.ImageTransparentColor = System.Drawing.Color.White
-        Me.ToolStripButton6.Name = "ToolStripButton6"
-        Me.ToolStripButton6.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton6.Tag = "4"
-        Me.ToolStripButton6.Text = "Set Background Colour"
+        Me.BackgroundColourToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BackgroundColourToolStripButton.Image = My.Resources.Resource1.background
+        Me.BackgroundColourToolStripButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.BackgroundColourToolStripButton.Name = "BackgroundColourToolStripButton"
+        Me.BackgroundColourToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.BackgroundColourToolStripButton.Tag = "4"
+        Me.BackgroundColourToolStripButton.Text = "Set Background Colour"
         '
-        'ToolStripButton7
+        'ForegroundColourToolStripButton
         '
-        Me.ToolStripButton7.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton7.Image = My.Resources.Resource1.Foreground
-        Me.ToolStripButton7.ImageTransparentColor = System.Drawing.Color.White
-        Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton7.Tag = "5"
-        Me.ToolStripButton7.Text = "Set Foreground Colour"
+        Me.ForegroundColourToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ForegroundColourToolStripButton.Image = My.Resources.Resource1.Foreground
+        Me.ForegroundColourToolStripButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.ForegroundColourToolStripButton.Name = "ForegroundColourToolStripButton"
+        Me.ForegroundColourToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.ForegroundColourToolStripButton.Tag = "5"
+        Me.ForegroundColourToolStripButton.Text = "Set Foreground Colour"
         '
         'LoadLabelTextToolStripMenuItem
         '
@@ -2010,7 +2010,7 @@ Private Sub InitializeComponent()
         '
         'LabelTypeToolStripMenuItem
         '
-        Me.LabelTypeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PanelsToolStripMenuItem, Me.FibrePanelsToolStripMenuItem, Me.OutletsToolStripMenuItem, Me.MiscellaneousToolStripMenuItem, Me.HomeNetwroksToolStripMenuItem, Me.CableLabelsToolStripMenuItem})
+        Me.LabelTypeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PanelsToolStripMenuItem, Me.FibrePanelsToolStripMenuItem, Me.OutletsToolStripMenuItem, Me.MiscellaneousToolStripMenuItem, Me.HomeNetworksToolStripMenuItem, Me.CableLabelsToolStripMenuItem})
         Me.LabelTypeToolStripMenuItem.Name = "LabelTypeToolStripMenuItem"
         Me.LabelTypeToolStripMenuItem.Size = New System.Drawing.Size(76, 20)
         Me.LabelTypeToolStripMenuItem.Text = "Label Type"
@@ -2105,7 +2105,7 @@ Private Sub InitializeComponent()
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton8, Me.ToolStripSeparator23, Me.ToolStripButton3, Me.ToolStripButton4, Me.ToolStripSeparator13, Me.ToolStripButton5, Me.ToolStripButton10, Me.ToolStripButton11, Me.ToolStripSeparator29, Me.ToolStripButtonBold, Me.ToolStripButtonItalic, Me.ToolStripButtonUnderline, Me.ToolStripSeparator27, Me.ToolStripButton6, Me.ToolStripButton7, Me.ToolStripButton9})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripButton, Me.SaveToolStripButton, Me.ExitToolStripButton, Me.ToolStripSeparator23, Me.PrintToolStripButton, Me.PrintPreviewToolStripButton, Me.ToolStripSeparator13, Me.FontToolStripButton, Me.FontFamilyToolStripComboBox, Me.FontSizeToolStripComboBox, Me.ToolStripSeparator29, Me.ToolStripButtonBold, Me.ToolStripButtonItalic, Me.ToolStripButtonUnderline, Me.ToolStripSeparator27, Me.BackgroundColourToolStripButton, Me.ForegroundColourToolStripButton, Me.EvenForegroundColourToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(967, 25)
@@ -2122,20 +2122,20 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
         Me.ToolStripSeparator13.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripButton10
+        'FontFamilyToolStripComboBox
         '
-        Me.ToolStripButton10.AutoToolTip = True
-        Me.ToolStripButton10.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripButton10.Name = "ToolStripButton10"
-        Me.ToolStripButton10.Size = New System.Drawing.Size(125, 25)
-        Me.ToolStripButton10.ToolTipText = "Set font family"
+        Me.FontFamilyToolStripComboBox.AutoToolTip = True
+        Me.FontFamilyToolStripComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.FontFamilyToolStripComboBox.Name = "FontFamilyToolStripComboBox"
+        Me.FontFamilyToolStripComboBox.Size = New System.Drawing.Size(125, 25)
+        Me.FontFamilyToolStripComboBox.ToolTipText = "Set font family"
         '
-        'ToolStripButton11
+        'FontSizeToolStripComboBox
         '
-        Me.ToolStripButton11.AutoSize = False
-        Me.ToolStripButton11.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripButton11.Name = "ToolStripButton11"
-        Me.ToolStripButton11.Size = New System.Drawing.Size(50, 23)
+        Me.FontSizeToolStripComboBox.AutoSize = False
+        Me.FontSizeToolStripComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.FontSizeToolStripComboBox.Name = "FontSizeToolStripComboBox"
+        Me.FontSizeToolStripComboBox.Size = New System.Drawing.Size(50, 23)
         '
         'ToolStripSeparator29
         '
@@ -2177,15 +2177,15 @@ Private Sub InitializeComponent()
         Me.ToolStripSeparator27.Name = "ToolStripSeparator27"
         Me.ToolStripSeparator27.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripButton9
+        'EvenForegroundColourToolStripButton
         '
-        Me.ToolStripButton9.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton9.Image = My.Resources.Resource1.Foreground
-        Me.ToolStripButton9.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton9.Name = "ToolStripButton9"
-        Me.ToolStripButton9.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton9.Text = "Set Even Foreground Colour"
-        Me.ToolStripButton9.Visible = False
+        Me.EvenForegroundColourToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.EvenForegroundColourToolStripButton.Image = My.Resources.Resource1.Foreground
+        Me.EvenForegroundColourToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.EvenForegroundColourToolStripButton.Name = "EvenForegroundColourToolStripButton"
+        Me.EvenForegroundColourToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.EvenForegroundColourToolStripButton.Text = "Set Even Foreground Colour"
+        Me.EvenForegroundColourToolStripButton.Visible = False
         '
         'ToolStripButtonOpen
         '
@@ -2265,25 +2265,25 @@ Private Sub InitializeComponent()
         Me.pictboxProduct.TabIndex = 17
         Me.pictboxProduct.TabStop = False
         '
-        'Label13
+        'lblTotalLabels
         '
-        Me.Label13.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Label13.AutoSize = True
-        Me.Label13.Location = New System.Drawing.Point(595, 521)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(77, 13)
-        Me.Label13.TabIndex = 18
-        Me.Label13.Text = "Total Labels = "
+        Me.lblTotalLabels.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblTotalLabels.AutoSize = True
+        Me.lblTotalLabels.Location = New System.Drawing.Point(595, 521)
+        Me.lblTotalLabels.Name = "lblTotalLabels"
+        Me.lblTotalLabels.Size = New System.Drawing.Size(77, 13)
+        Me.lblTotalLabels.TabIndex = 18
+        Me.lblTotalLabels.Text = "Total Labels = "
         '
-        'Label14
+        'lblTotalPages
         '
-        Me.Label14.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Label14.AutoSize = True
-        Me.Label14.Location = New System.Drawing.Point(595, 544)
-        Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(112, 13)
-        Me.Label14.TabIndex = 19
-        Me.Label14.Text = "Total Printed Pages = "
+        Me.lblTotalPages.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblTotalPages.AutoSize = True
+        Me.lblTotalPages.Location = New System.Drawing.Point(595, 544)
+        Me.lblTotalPages.Name = "lblTotalPages"
+        Me.lblTotalPages.Size = New System.Drawing.Size(112, 13)
+        Me.lblTotalPages.TabIndex = 19
+        Me.lblTotalPages.Text = "Total Printed Pages = "
         '
         'imglstProducts
         '
@@ -2295,8 +2295,8 @@ Private Sub InitializeComponent()
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(967, 568)
-        Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.Label13)
+        Me.Controls.Add(Me.lblTotalPages)
+        Me.Controls.Add(Me.lblTotalLabels)
         Me.Controls.Add(Me.pictboxProduct)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.lstComplete)

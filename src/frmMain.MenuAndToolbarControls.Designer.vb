@@ -11,7 +11,7 @@ Partial Class frmMain
     Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrintedLabelTypes As System.Windows.Forms.TextBox
     Friend WithEvents ToolStripButtonBold As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButtonItalic As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButtonUnderline As System.Windows.Forms.ToolStripButton
@@ -25,15 +25,15 @@ Partial Class frmMain
     Friend WithEvents lstComplete As System.Windows.Forms.ListBox
     Friend WithEvents PrintLeadingZerosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pictboxProduct As System.Windows.Forms.PictureBox
-    Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents lblTotalPages As System.Windows.Forms.Label
+    Friend WithEvents lblTotalLabels As System.Windows.Forms.Label
+    Friend WithEvents FontFamilyToolStripComboBox As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents FontSizeToolStripComboBox As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents imglstProducts As System.Windows.Forms.ImageList
     Friend WithEvents SwingFrameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PortLabelsTwelveWayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwingFrameSingleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -25,7 +25,7 @@ Partial Public Class frmMain
         LabelColour = Color.White
         FontColour = Color.Black
 
-        SplashTimer = 0
+        SplashTicks = 0
 
         ' Stays True from here through InitializeComponent; code that reads it can tell start-up
         ' from later user changes.

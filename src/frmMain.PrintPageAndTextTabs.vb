@@ -307,7 +307,7 @@ Partial Public Class frmMain
 
         ' The total and the page count are refreshed together with the list, so all three always
         ' describe the same run.
-        Label13.Text = "Total Labels = " & myLabels.TotalLabels
+        lblTotalLabels.Text = "Total Labels = " & myLabels.TotalLabels
 
         ' The page count depends on the current layout's rows and labels per row as well as the
         ' total.
@@ -317,7 +317,7 @@ Partial Public Class frmMain
 
     Private Sub NumberOfPrintedPages()
         ' calculate how many pages of labels we have once they've been printed
-        Label14.Text = "Total Printed Pages = " & System.Math.Ceiling(myLabels.TotalLabels / (LabelType.RowsPerPage * LabelType.LabelsPerRow)).ToString
+        lblTotalPages.Text = "Total Printed Pages = " & System.Math.Ceiling(myLabels.TotalLabels / (LabelType.RowsPerPage * LabelType.LabelsPerRow)).ToString
     End Sub
 
 #End Region

@@ -859,7 +859,7 @@ Partial Public Class frmMain
         strVer = " - V" & nMajor.ToString & "." & nMinor.ToString & "." & nRevision.ToString
         Me.Text = "DrariLio Alpha Label" & strVer
 
-        ToolStripButton11.Width = 50
+        FontSizeToolStripComboBox.Width = 50
         PopulateFonts()
         PopulateSizes()
 
@@ -869,8 +869,8 @@ Partial Public Class frmMain
 
         SplashScreen = New splash
         SplashScreen.Show()
-        ' Timer1 hides and disposes of the splash after five ticks.
-        Timer1.Enabled = True
+        ' tmrSplash hides and disposes of the splash after five ticks.
+        tmrSplash.Enabled = True
         Application.DoEvents()
         LabelType = CType(Labels.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
         SwitchAllLabelsOff()
@@ -979,13 +979,13 @@ Partial Public Class frmMain
         cmbSimpleDelimiter.Items.Add(".")
         cmbSimpleDelimiter.SelectedIndex = 1
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub tmrSplash_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSplash.Tick
         ' CShort is needed under Option Strict because Short + Integer yields an Integer.
-        SplashTimer = CShort(SplashTimer + 1)
+        SplashTicks = CShort(SplashTicks + 1)
         ' The splash stays up for five timer intervals.
-        If SplashTimer >= 5 Then
-            SplashTimer = 0
-            Timer1.Enabled = False
+        If SplashTicks >= 5 Then
+            SplashTicks = 0
+            tmrSplash.Enabled = False
             SplashScreen.Hide()
             SplashScreen.Dispose()
             SplashScreen = Nothing
@@ -1209,17 +1209,17 @@ Partial Public Class frmMain
         ' get the installed fonts
         Dim ff() As FontFamily = ifc.Families
         For Each FontFamily In ff
-            ToolStripButton10.Items.Add(FontFamily.Name)
-            ToolStripButton10.Text = "Arial"
+            FontFamilyToolStripComboBox.Items.Add(FontFamily.Name)
+            FontFamilyToolStripComboBox.Text = "Arial"
         Next
     End Sub
     Private Sub PopulateSizes()
         Dim ss As Short
         ' insert the sizes into the combo
         For ss = 6 To 48 Step 2
-            ToolStripButton11.Items.Add(ss)
+            FontSizeToolStripComboBox.Items.Add(ss)
         Next
-        ToolStripButton11.Text = CStr(8)
+        FontSizeToolStripComboBox.Text = CStr(8)
     End Sub
 
 #End Region

@@ -284,7 +284,7 @@ Partial Public Class frmMain
        GenerateCompleteValues()
    End Sub
 
-   Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+   Private Sub btnMoveLabelUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMoveLabelUp.Click
 
        If lstLabels.SelectedIndex <> -1 Then
            ' CShort narrows the index to Int16, so an index above 32767 throws OverflowException.
@@ -308,7 +308,7 @@ Partial Public Class frmMain
        End If
    End Sub
 
-   Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+   Private Sub btnMoveLabelDown_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMoveLabelDown.Click
 
        If lstLabels.SelectedIndex <> -1 Then
            Dim i As Int16 = CShort(lstLabels.SelectedIndex)
@@ -356,7 +356,7 @@ Partial Public Class frmMain
        RefreshCompleteListing()
    End Sub
 
-   Private Sub btnImportLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportLabels.Click, ToolStripButton1.Click
+   Private Sub btnImportLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportLabels.Click, OpenToolStripButton.Click
        Dim myFileDialog As New OpenFileDialog
        myFileDialog.Filter = "CSV Files (*.csv)|*.csv"
        myFileDialog.InitialDirectory = GetFolderPath(SpecialFolder.Personal)
@@ -384,7 +384,7 @@ Partial Public Class frmMain
 
    End Sub
 
-   Private Sub btnSaveLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLabels.Click, SaveLabelTextToolStripMenuItem.Click, ToolStripButton2.Click
+   Private Sub btnSaveLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveLabels.Click, SaveLabelTextToolStripMenuItem.Click, SaveToolStripButton.Click
        Dim mySaveDialog As New SaveFileDialog
        mySaveDialog.Filter = "CSV Files (*.csv)|*.csv"
        mySaveDialog.InitialDirectory = GetFolderPath(SpecialFolder.Personal)
@@ -399,7 +399,7 @@ Partial Public Class frmMain
 
    End Sub
 
-   Private Sub ToolStripButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+   Private Sub PrintToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
        ' The two cable label types print in portrait and every other type in landscape. An
        ' exception while setting orientation is ignored, and printing goes ahead with the
        ' existing setting. PrintToolStripMenuItem_Click repeats this logic, so both must change
@@ -417,23 +417,23 @@ Partial Public Class frmMain
        PrintDocument1.Print()
    End Sub
 
-   Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+   Private Sub PrintPreviewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripButton.Click
        PrintPreview()
    End Sub
 
-   Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+   Private Sub FontToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontToolStripButton.Click
        SetFont()
    End Sub
 
-   Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+   Private Sub BackgroundColourToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackgroundColourToolStripButton.Click
        SetBackGroundColour()
    End Sub
 
-   Private Sub ToolStripButton7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
+   Private Sub ForegroundColourToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ForegroundColourToolStripButton.Click
        SetForeGroundColour()
    End Sub
 
-   Private Sub ToolStripButton9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+   Private Sub EvenForegroundColourToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EvenForegroundColourToolStripButton.Click
        SetEvenForeGroundColour()
    End Sub
 
@@ -453,11 +453,11 @@ Partial Public Class frmMain
        ProcessFontEmphasis()
    End Sub
 
-   Private Sub ToolStripButton10_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton10.SelectedIndexChanged
+   Private Sub FontFamilyToolStripComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontFamilyToolStripComboBox.SelectedIndexChanged
        ' While bStartUp is True a selection change is ignored and the font is left as it is.
        If bStartUp = False Then
            ' Only the family changes; size and style are carried over from the current font.
-           Dim myFont As New Font(ToolStripButton10.SelectedItem.ToString, Alpha_Labels.Labels.Font.Size, Alpha_Labels.Labels.Font.Style)
+           Dim myFont As New Font(FontFamilyToolStripComboBox.SelectedItem.ToString, Alpha_Labels.Labels.Font.Size, Alpha_Labels.Labels.Font.Style)
            Alpha_Labels.Labels.Font = myFont
            ' The new font is assigned before CheckFit runs, so the fit check and ConfigureLabels
            ' both see it.
@@ -467,11 +467,11 @@ Partial Public Class frmMain
 
    End Sub
 
-   Private Sub ToolStripButton11_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton11.SelectedIndexChanged
+   Private Sub FontSizeToolStripComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontSizeToolStripComboBox.SelectedIndexChanged
        If bStartUp = False Then
            ' CSng parses the selected item's text, so an item that is not a number throws
            ' InvalidCastException. Family and style are kept.
-           Dim myFont As New Font(Alpha_Labels.Labels.Font.Name, CSng(ToolStripButton11.SelectedItem.ToString), Alpha_Labels.Labels.Font.Style)
+           Dim myFont As New Font(Alpha_Labels.Labels.Font.Name, CSng(FontSizeToolStripComboBox.SelectedItem.ToString), Alpha_Labels.Labels.Font.Style)
            Alpha_Labels.Labels.Font = myFont
            CheckFit(myLabels.Name)
            ConfigureLabels()
@@ -519,7 +519,7 @@ Partial Public Class frmMain
    ''' End stops the process at once without raising the form's closing events. Anything that must
    ''' run on exit has to come before it.
    ''' </summary>
-   Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripButton8.Click
+   Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripButton.Click
        PrintPreviewDialog1.Dispose()
        PageSetupDialog1.Dispose()
        PrintDialog1.Dispose()
@@ -551,7 +551,7 @@ Partial Public Class frmMain
        ' The splash form is reused as the About box by showing its button and giving it a fixed
        ' border.
        Dim splash As New splash
-       splash.Button1.Visible = True
+       splash.btnOK.Visible = True
        splash.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
        splash.Text = "Ahout Alpha Label V5"
        If splash.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -598,12 +598,12 @@ Partial Public Class frmMain
        UnshieldedC6EcoPanelToolStripMenuItem.Checked = False
        ShieldedC6EcoPanelToolStripMenuItem.Checked = False
        PortLabelsTwelveWayToolStripMenuItem.Checked = False
-       AlphaSnapToolStripMenuItem1.Checked = False
-       MegabandToolStripMenuItem1.Checked = False
+       AlphaSnapOutletToolStripMenuItem.Checked = False
+       MegabandOutletToolStripMenuItem.Checked = False
        TripleToolStripMenuItem.Checked = False
        WindowsillToolStripMenuItem.Checked = False
        RapidNetPodToolStripMenuItem.Checked = False
-       CToolStripMenuItem.Checked = False
+       Vertical6CToolStripMenuItem.Checked = False
        Angled6CToolStripMenuItem.Checked = False
        EasyclipToolStripMenuItem.Checked = False
        TwinAngledLegrandMenuItem.Checked = False
@@ -615,8 +615,8 @@ Partial Public Class frmMain
        SubFloorBox12PortToolStripMenuItem.Checked = False
        SubFloorBox16PortToolStripMenuItem.Checked = False
        SubFloorBox24PortToolStripMenuItem.Checked = False
-       WayLanlockToolStripMenuItem.Checked = False
-       WayLanlockToolStripMenuItem1.Checked = False
+       LanLock3WayToolStripMenuItem.Checked = False
+       LanLock6WayToolStripMenuItem.Checked = False
        InterlockToolStripMenuItem.Checked = False
        SwingFrameToolStripMenuItem.Checked = False
        SwingFrameSingleToolStripMenuItem.Checked = False

@@ -41,17 +41,17 @@ Partial Class frmMain
     Friend WithEvents btnAddLabel As System.Windows.Forms.Button
     Friend WithEvents lstLabels As System.Windows.Forms.ListBox
     Friend WithEvents txtLabelText As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnMoveLabelUp As System.Windows.Forms.Button
+    Friend WithEvents btnMoveLabelDown As System.Windows.Forms.Button
+    Friend WithEvents tmrSplash As System.Windows.Forms.Timer
+    Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BackgroundColourToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ForegroundColourToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LabelStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -109,7 +109,7 @@ Partial Public Class frmMain
     Friend WithEvents SetForegroundColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetBackgroundColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ExitToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents PanelsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MegabandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RapidNetSubFloorBoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -125,7 +125,7 @@ Partial Public Class frmMain
     Friend WithEvents LanSlideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OutletsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MiscellaneousToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HomeNetwroksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HomeNetworksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
@@ -142,9 +142,9 @@ Partial Public Class frmMain
     Friend WithEvents SingleLabelFourPortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ShieldedKeystoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AlphaSnapToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MegabandToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlphaSnapOutletToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MegabandOutletToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Vertical6CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Angled6CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WindowsillToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TripleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -155,8 +155,8 @@ Partial Public Class frmMain
     Friend WithEvents SubFloorBox16PortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SubFloorBox24PortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents WayLanlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WayLanlockToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanLock3WayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LanLock6WayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InterlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TwinAngledLegrandMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
@@ -186,7 +186,7 @@ Partial Public Class frmMain
     Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PrintAllLabelTypesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EvenForegroundColourToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CableLabelsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WideCableLabelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 #End Region
@@ -195,7 +195,7 @@ Partial Public Class frmMain
     ''' past 32767 raises OverflowException. Under Option Strict On, an Integer result must go
     ''' through CShort before it is stored here.
     ''' </summary>
-    Public SplashTimer As Short
+    Public SplashTicks As Short
     Public SplashScreen As splash
     ''' <summary>
     ''' Both flags start as False and are Private, so only frmMain, including its other Partial

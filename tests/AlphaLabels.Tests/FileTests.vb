@@ -37,12 +37,12 @@ Public Class FileTests
             WithModal(Sub() f.SaveLabelTextToolStripMenuItem.PerformClick(), Sub(m) ChooseFile(m, fromMenu))
             Assert.Equal({"1", "2", "3"}, IO.File.ReadAllLines(fromMenu))
             f.txtNumericFirst.Text = "2"
-            WithModal(Sub() f.ToolStripButton2.PerformClick(), Sub(m) ChooseFile(m, fromToolbar))
+            WithModal(Sub() f.SaveToolStripButton.PerformClick(), Sub(m) ChooseFile(m, fromToolbar))
             Assert.Equal({"2", "3"}, IO.File.ReadAllLines(fromToolbar))
             WithModal(Sub() f.LoadLabelTextToolStripMenuItem.PerformClick(), Sub(m) ChooseFile(m, fromMenu))
             Assert.Equal({"1", "2", "3"}, Listed(f.lstLabels))
             Assert.Equal({"1", "2", "3"}, Listed(f.lstComplete))
-            WithModal(Sub() f.ToolStripButton1.PerformClick(), Sub(m) ChooseFile(m, fromToolbar))
+            WithModal(Sub() f.OpenToolStripButton.PerformClick(), Sub(m) ChooseFile(m, fromToolbar))
             Assert.Equal({"2", "3"}, Listed(f.lstLabels))
             Assert.Equal({"2", "3"}, Listed(f.lstComplete))
         Finally
@@ -60,7 +60,7 @@ Public Class FileTests
             Dim buttonShown As Boolean
             WithModal(Sub() f.AboutToolStripMenuItem1.PerformClick(), Sub(m)
                                                                         shown = TryCast(m, splash)
-                                                                        buttonShown = shown IsNot Nothing AndAlso shown.Button1.Visible
+                                                                        buttonShown = shown IsNot Nothing AndAlso shown.btnOK.Visible
                                                                         Press(m, "OK")
                                                                     End Sub)
             Assert.True(buttonShown)

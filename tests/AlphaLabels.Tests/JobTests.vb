@@ -9,7 +9,7 @@ Public Class JobTests
             f.txtNumericLast.Text = "9"
             Assert.Equal({"5", "6", "7", "8", "9"}, Listed(f.lstComplete))
             Assert.Equal({"5", "6", "7", "8"}, {f.lblNumeric1.Text, f.lblNumeric2.Text, f.lblNumeric3.Text, f.lblNumeric4.Text})
-            Assert.Equal("Total Labels = 5", f.Label13.Text)
+            Assert.Equal("Total Labels = 5", f.lblTotalLabels.Text)
             f.txtNumericLast.Text = "x"
             Assert.Equal("Please enter a numerical value", f.ErrorProvider1.GetError(f.txtNumericLast))
         Finally
@@ -97,10 +97,10 @@ Public Class JobTests
             f.btnAddLabel.PerformClick()
             Assert.Equal({"A", "B", "C"}, Listed(f.lstComplete))
             f.lstLabels.SelectedIndex = 2
-            f.Button1.PerformClick()
+            f.btnMoveLabelUp.PerformClick()
             Assert.Equal({"A", "C", "B"}, Listed(f.lstLabels))
             f.lstLabels.SelectedIndex = 0
-            f.Button2.PerformClick()
+            f.btnMoveLabelDown.PerformClick()
             Assert.Equal({"C", "A", "B"}, Listed(f.lstComplete))
             f.lstLabels.SelectedIndex = 1
             f.btnDeleteLabel.PerformClick()
@@ -144,7 +144,7 @@ Public Class JobTests
                 Assert.Equal(f.myLabels.Name.ToLower(), f.LabelType.LabelTitle.ToLower())
                 Assert.NotSame(before, f.pictboxProduct.Image)
                 Dim pages = Math.Ceiling(24 / (f.LabelType.RowsPerPage * f.LabelType.LabelsPerRow))
-                Assert.Equal("Total Printed Pages = " & pages, f.Label14.Text)
+                Assert.Equal("Total Printed Pages = " & pages, f.lblTotalPages.Text)
             Next
             f.GlobalToolStripMenuItem.PerformClick()
             Assert.Equal(384, f.LabelType.LabelsPerPage)
@@ -178,12 +178,12 @@ Public Class JobTests
         Try
             WithModal(Sub() f.SetFontToolStripMenuItem.PerformClick(), Sub(m) ChooseFontSize(m, 12))
             Assert.Equal(12, f.lblNumeric1.Font.Size)
-            WithModal(Sub() f.ToolStripButton5.PerformClick(), Sub(m) ChooseFontSize(m, 14))
+            WithModal(Sub() f.FontToolStripButton.PerformClick(), Sub(m) ChooseFontSize(m, 14))
             Assert.Equal(14, f.lblAdvanced4.Font.Size)
-            f.ToolStripButton11.SelectedIndex = f.ToolStripButton11.Items.IndexOf(CShort(10))
+            f.FontSizeToolStripComboBox.SelectedIndex = f.FontSizeToolStripComboBox.Items.IndexOf(CShort(10))
             Assert.Equal(10, f.lblSimple2.Font.Size)
-            Dim family = f.ToolStripButton10.Items.Cast(Of String).First(Function(n) n <> f.lblComp1.Font.Name)
-            f.ToolStripButton10.SelectedItem = family
+            Dim family = f.FontFamilyToolStripComboBox.Items.Cast(Of String).First(Function(n) n <> f.lblComp1.Font.Name)
+            f.FontFamilyToolStripComboBox.SelectedItem = family
             Assert.Equal(family, f.lblComp1.Font.Name)
             f.ToolStripButtonBold.PerformClick()
             f.ToolStripButtonUnderline.PerformClick()
@@ -202,10 +202,10 @@ Public Class JobTests
         Try
             WithModal(Sub() f.SetForegroundColourToolStripMenuItem.PerformClick(), Sub(m) ChooseColour(m, Color.Red))
             Assert.Equal(Color.Red.ToArgb(), f.lblNumeric1.ForeColor.ToArgb())
-            WithModal(Sub() f.ToolStripButton6.PerformClick(), Sub(m) ChooseColour(m, Color.Yellow))
+            WithModal(Sub() f.BackgroundColourToolStripButton.PerformClick(), Sub(m) ChooseColour(m, Color.Yellow))
             Assert.Equal(Color.Yellow.ToArgb(), f.lblComp4.BackColor.ToArgb())
             WithModal(Sub() f.SetBackgroundColourToolStripMenuItem.PerformClick(), Sub(m) ChooseColour(m, Color.Lime))
-            WithModal(Sub() f.ToolStripButton7.PerformClick(), Sub(m) ChooseColour(m, Color.Blue))
+            WithModal(Sub() f.ForegroundColourToolStripButton.PerformClick(), Sub(m) ChooseColour(m, Color.Blue))
             Assert.Equal(Color.Blue.ToArgb(), f.lblSimple3.ForeColor.ToArgb())
             Assert.Equal(Color.Lime.ToArgb(), f.lblSimple3.BackColor.ToArgb())
             ' The first cell of an AlphaSnap 24 strip starts about 31 by 26 hundredths in.

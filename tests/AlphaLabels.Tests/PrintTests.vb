@@ -44,7 +44,7 @@ Public Class PrintTests
     Sub TextTooBigForTheCellCancelsTheJob()
         Dim f = OpenMain()
         Try
-            Dim warning = WithModal(Sub() f.ToolStripButton11.SelectedItem = CShort(48), Sub(m) Press(m, "OK"))
+            Dim warning = WithModal(Sub() f.FontSizeToolStripComboBox.SelectedItem = CShort(48), Sub(m) Press(m, "OK"))
             Assert.StartsWith("Font Warning: The chosen font is too large", warning)
             Dim cancelled As New List(Of Boolean)
             AddHandler f.PrintDocument1.PrintPage, Sub(s, e) cancelled.Add(e.Cancel)
@@ -69,12 +69,12 @@ Public Class PrintTests
             Dim pages As Integer = 0
             AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages += 1
             f.PrintDocument1.PrintController = New PreviewPrintController
-            Dim message = WithModal(Sub() f.ToolStripButton3.PerformClick(), Sub(m) Press(m, "OK"))
+            Dim message = WithModal(Sub() f.PrintToolStripButton.PerformClick(), Sub(m) Press(m, "OK"))
             Assert.StartsWith("Printing Error", message)
             Assert.Equal(2, pages)
             f.myLabels.RemoveAt(240)
             pages = 0
-            f.ToolStripButton3.PerformClick()
+            f.PrintToolStripButton.PerformClick()
             Assert.Equal(1, pages)
             Assert.Equal(0, f.nThisLabel)
         Finally
@@ -97,7 +97,7 @@ Public Class PrintTests
             f.txtNumericLast.Text = "500"
             Dim pages As Integer = 0
             AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages += 1
-            For Each preview As ToolStripItem In {f.ToolStripButton4, f.PrintPreviewToolStripMenuItem1}
+            For Each preview As ToolStripItem In {f.PrintPreviewToolStripButton, f.PrintPreviewToolStripMenuItem1}
                 pages = 0
                 Dim shown As Form = Nothing
                 WithModal(Sub() preview.PerformClick(), Sub(m)
@@ -119,7 +119,7 @@ Public Class PrintTests
         Dim written = NewPdf(Sub(f)
                                  f.RapidNetSubFloorBoxToolStripMenuItem.PerformClick()
                                  f.txtNumericLast.Text = "700"
-                                 f.ToolStripButton3.PerformClick()
+                                 f.PrintToolStripButton.PerformClick()
                              End Sub)
         ' RapidNetFloorBox holds 300 labels a page.
         Assert.Equal(3, PdfPages(written))
@@ -141,7 +141,7 @@ Public Class PrintTests
                                                                                                      WaitFor(Function() pages = 3, 20)
                                                                                                      m.Close()
                                                                                                  End Sub)
-                                 f.ToolStripButton3.PerformClick()
+                                 f.PrintToolStripButton.PerformClick()
                              End Sub)
         Assert.Equal(3, PdfPages(written))
     End Sub
