@@ -11,7 +11,7 @@ Partial Public Class frmMain
         GlobalBottomMenuToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("GlobalPanelBottom"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("GlobalPanelBottom"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "GlobalPanelBottom"
 
@@ -28,7 +28,7 @@ Partial Public Class frmMain
         LanSlideToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("LanSlidePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("LanSlidePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "LanSlidePanel"
 
@@ -43,7 +43,7 @@ Partial Public Class frmMain
         UnshieldedEcoPanelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("UnshieldedECOPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("UnshieldedECOPanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "UnshieldedECOPanel"
 
@@ -58,7 +58,7 @@ Partial Public Class frmMain
         UnshieldedC6EcoPanelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("UnshieldedC6ECOPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("UnshieldedC6ECOPanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "UnshieldedC6ECOPanel"
 
@@ -73,7 +73,7 @@ Partial Public Class frmMain
         ShieldedEcoPanelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("ShieldedECOPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("ShieldedECOPanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "ShieldedECOPanel"
 
@@ -88,7 +88,7 @@ Partial Public Class frmMain
         ShieldedC6EcoPanelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("ShieldedC6ECOPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("ShieldedC6ECOPanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "ShieldedC6ECOPanel"
 
@@ -103,7 +103,7 @@ Partial Public Class frmMain
         PortLabelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("RapidNetPanelPorts"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("RapidNetPanelPorts"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "RapidNetPanelPorts"
 
@@ -118,7 +118,7 @@ Partial Public Class frmMain
         SingleLabelsToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("RapidNetPanelSingle"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("RapidNetPanelSingle"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "RapidNetPanelSingle"
 
@@ -133,7 +133,7 @@ Partial Public Class frmMain
         ShieldedKeystoneToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("ShieldedKeystonePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("ShieldedKeystonePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "ShieldedKeystonePanel"
 
@@ -148,7 +148,7 @@ Partial Public Class frmMain
         AlphaSnapOutletToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("AlphaSnapOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("AlphaSnapOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "AlphaSnapOutlet"
 
@@ -163,7 +163,7 @@ Partial Public Class frmMain
         EasyclipToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("EasyClipOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("EasyClipOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "EasyClipOutlet"
 
@@ -178,7 +178,7 @@ Partial Public Class frmMain
         MegabandOutletToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("MegabandOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("MegabandOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "MegabandOutlet"
 
@@ -193,7 +193,7 @@ Partial Public Class frmMain
         TripleToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("TripleOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("TripleOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "TripleOutlet"
 
@@ -208,7 +208,7 @@ Partial Public Class frmMain
         WindowsillToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("WindowsillOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("WindowsillOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "WindowsillOutlet"
 
@@ -223,7 +223,7 @@ Partial Public Class frmMain
         RapidNetPodToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("RapidNetPodOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("RapidNetPodOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "RapidNetPodOutlet"
 
@@ -238,7 +238,7 @@ Partial Public Class frmMain
         Vertical6CToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("Vertical6COutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("Vertical6COutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "Vertical6COutlet"
 
@@ -253,7 +253,7 @@ Partial Public Class frmMain
         Angled6CToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("Angled6COutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("Angled6COutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "Angled6COutlet"
 
@@ -268,7 +268,7 @@ Partial Public Class frmMain
         RapidNetSubFloorBoxToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("RapidNetFloorBox"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("RapidNetFloorBox"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "RapidNetFloorBox"
 
@@ -283,7 +283,7 @@ Partial Public Class frmMain
         TwinAngledLegrandMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("TwinLegrandOutlet"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("TwinLegrandOutlet"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "TwinLegrandOutlet"
 
@@ -298,7 +298,7 @@ Partial Public Class frmMain
         WideCableLabelToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("CableLabelCable"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("CableLabelCable"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "CableLabelCable"
 
@@ -315,7 +315,7 @@ Partial Public Class frmMain
         NarrowCableLabel127mmToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("CableLabelNarrow"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("CableLabelNarrow"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "CableLabelNarrow"
 
@@ -332,7 +332,7 @@ Partial Public Class frmMain
         SubFloorBox8PortToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SubFloorBox8Misc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SubFloorBox8Misc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SubFloorBox8Misc"
 
@@ -347,7 +347,7 @@ Partial Public Class frmMain
         SubFloorBox12PortToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SubFloorBox12Misc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SubFloorBox12Misc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SubFloorBox12Misc"
 
@@ -362,7 +362,7 @@ Partial Public Class frmMain
         SubFloorBox16PortToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SubFloorBox16Misc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SubFloorBox16Misc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SubFloorBox16Misc"
 
@@ -377,7 +377,7 @@ Partial Public Class frmMain
         SubFloorBox24PortToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SubFloorBox24Misc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SubFloorBox24Misc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SubFloorBox24Misc"
 
@@ -392,7 +392,7 @@ Partial Public Class frmMain
         LanLock3WayToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("LanLock3WayMisc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("LanLock3WayMisc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "LanLock3WayMisc"
 
@@ -406,7 +406,7 @@ Partial Public Class frmMain
 
         LanLock6WayToolStripMenuItem.Checked = True
 
-        LabelType = CType(Labels.LabelDefinitions("LanLock6WayMisc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("LanLock6WayMisc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "LanLock6WayMisc"
 
@@ -421,7 +421,7 @@ Partial Public Class frmMain
         InterlockToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("InterLockMisc"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("InterLockMisc"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "InterLockMisc"
 
@@ -436,7 +436,7 @@ Partial Public Class frmMain
         SwingFrameToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SwingFrame"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SwingFrame"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SwingFrame"
 
@@ -451,7 +451,7 @@ Partial Public Class frmMain
         SwingFrameSingleToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SwingFrameSingle"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SwingFrameSingle"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SwingFrameSingle"
 
@@ -466,7 +466,7 @@ Partial Public Class frmMain
         PortSTIIToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("STFibrePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("STFibrePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "STFibrePanel"
 
@@ -481,7 +481,7 @@ Partial Public Class frmMain
         PortSCSimplexToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("SCSimplexFibrePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("SCSimplexFibrePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "SCSimplexFibrePanel"
 
@@ -496,7 +496,7 @@ Partial Public Class frmMain
         PortLCToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("LCFibrePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("LCFibrePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "LCFibrePanel"
 
@@ -511,7 +511,7 @@ Partial Public Class frmMain
         PortMTRJToolStripMenuItem.Checked = True
 
         ' Create a New Label Definition Object and Populate it
-        LabelType = CType(Labels.LabelDefinitions("MTRJFibrePanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions("MTRJFibrePanel"), clsLabelDetail)
         ' Populate the Labels object
         myLabels.Name = "MTRJFibrePanel"
 
@@ -565,7 +565,7 @@ Partial Public Class frmMain
 
     Private Sub CheckFit(ByVal sKey As String)
         Dim oLabelDetail As New clsLabelDetail
-        oLabelDetail = CType(Labels.LabelDefinitions(sKey), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(sKey), clsLabelDetail)
         Dim LabelRec As Rectangle = oLabelDetail.Size
         ' Measured in hundredths of an inch, the units a printed page is drawn in, so the result
         ' matches the printed output rather than the screen.
@@ -588,7 +588,7 @@ Partial Public Class frmMain
 
         Dim oLabelDetail As New clsLabelDetail
         LabelTooBig = False
-        oLabelDetail = CType(Labels.LabelDefinitions(sLabelName), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(sLabelName), clsLabelDetail)
         Dim LabelRec As Rectangle = oLabelDetail.Size
         Dim Measure As Graphics = Graphics.FromImage(New Bitmap(1, 1))
         Measure.PageUnit = GraphicsUnit.Inch
@@ -629,7 +629,7 @@ Partial Public Class frmMain
     Private Sub PrintAllLabelTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllLabelTypesToolStripMenuItem.Click
         ' Each entry is converted to clsLabelDetail; an entry of any other type would raise
         ' InvalidCastException and stop the loop.
-        For Each oLabel As clsLabelDetail In Labels.LabelDefinitions
+        For Each oLabel As clsLabelDetail In Definitions.LabelDefinitions
             LabelType = oLabel
             ' The print routines look up LabelDefinitions by myLabels.Name, so LabelTitle must
             ' equal the key each definition is stored under.
@@ -707,7 +707,7 @@ Partial Public Class frmMain
 
         oLabelDetail = New clsLabelDetail
 
-        oLabelDetail = CType(Labels.LabelDefinitions(myLabels.Name), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         ' Unit Single Port is 13mm wide, 46mm high
 
@@ -844,7 +844,7 @@ Partial Public Class frmMain
 
         oLabelDetail = New clsLabelDetail
 
-        oLabelDetail = CType(Labels.LabelDefinitions(myLabels.Name), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         LabelRec = oLabelDetail.Size
 
@@ -935,7 +935,7 @@ Partial Public Class frmMain
 
         oLabelDetail = New clsLabelDetail
 
-        oLabelDetail = CType(Labels.LabelDefinitions(myLabels.Name), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         LabelRec = oLabelDetail.Size
 
@@ -1025,7 +1025,7 @@ Partial Public Class frmMain
 
         oLabelDetail = New clsLabelDetail
 
-        oLabelDetail = CType(Labels.LabelDefinitions(myLabels.Name), clsLabelDetail)
+        oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         ' Cell width and height keep their fractional parts, while the positions below are rounded
         ' to whole units.

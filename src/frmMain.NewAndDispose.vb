@@ -33,7 +33,7 @@ Partial Public Class frmMain
         ' Numbers start without zero padding.
         bLeadingZeros = False
 
-        Labels = New clsLabelDefinitions
+        Definitions = New clsLabelDefinitions
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()

@@ -43,7 +43,7 @@ Partial Public Class frmMain
         thisLabelDetail = New clsLabelDetail
         ' The layout comes entirely from the definition stored under the current label name; the
         ' new instance above is replaced straight away.
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
 
         ' StripSize is a SizeF, unlike the Rectangle Size used by the other label types, so the
         ' positions below need CInt.
@@ -148,7 +148,7 @@ Partial Public Class frmMain
         myBrush = New SolidBrush(Labels.Colour)
 
         thisLabelDetail = New clsLabelDetail
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
 
         labelSize = thisLabelDetail.Size
 
@@ -236,7 +236,7 @@ Partial Public Class frmMain
         nLabelsPerRow = 4
 
         thisLabelDetail = New clsLabelDetail
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
 
         ' Verify the label will fit
@@ -336,7 +336,7 @@ Partial Public Class frmMain
         myBrush = New SolidBrush(Labels.Colour)
 
         thisLabelDetail = New clsLabelDetail
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
 
@@ -426,7 +426,7 @@ Partial Public Class frmMain
         myBrush = New SolidBrush(Labels.Colour)
 
         thisLabelDetail = New clsLabelDetail
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
 
@@ -517,7 +517,7 @@ Partial Public Class frmMain
         MyBackGroundBrush = New SolidBrush(Labels.BackgroundColour)
 
         thisLabelDetail = New clsLabelDetail
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
 
@@ -630,7 +630,7 @@ Partial Public Class frmMain
 
         myBrush = New SolidBrush(Labels.Colour)
 
-        thisLabelDetail = CType(Labels.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
+        thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
 
         labelSize = thisLabelDetail.Size
         stripSize = thisLabelDetail.StripSize
@@ -872,7 +872,7 @@ Partial Public Class frmMain
         ' tmrSplash hides and disposes of the splash after five ticks.
         tmrSplash.Enabled = True
         Application.DoEvents()
-        LabelType = CType(Labels.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
         SwitchAllLabelsOff()
         AlphaSnapHighDensityToolStripMenuItem.Checked = True
         HelpProvider1.HelpNamespace = Application.StartupPath & "\Alpha Label.chm"
@@ -882,7 +882,7 @@ Partial Public Class frmMain
         TabControl1.SelectedIndex = 0
 
         SwitchAllLabelsOff()
-        LabelType = CType(Labels.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
         AlphaSnapHighDensityToolStripMenuItem.Checked = True
 
         ' The name must match the definition key used for LabelType, because CheckFit and the
@@ -1233,7 +1233,7 @@ Partial Public Class frmMain
         PortLabelsTwelveWayToolStripMenuItem.Checked = True
         ' LabelType and myLabels.Name must name the same definition. CheckFit then checks the
         ' current text against it before the image is swapped.
-        LabelType = CType(Labels.LabelDefinitions.Item("RapidNet12WayPanelPorts"), clsLabelDetail)
+        LabelType = CType(Definitions.LabelDefinitions.Item("RapidNet12WayPanelPorts"), clsLabelDetail)
         myLabels.Name = "RapidNet12WayPanelPorts"
         CheckFit(myLabels.Name)
         LoadImage()

@@ -53,7 +53,7 @@ Partial Public Class frmMain
            Else
                ' CInt rounds a fractional entry to the nearest integer, with halves going to the
                ' even number, so 2.5 becomes 2 and 3.5 becomes 4.
-               Alpha_Labels.Labels.GenerateLabels(txtAltFirstConst.Text, cmbAltFirstDelim.Text, cmbAltFirstSeq.Text, cmbAltLastSeq.Text, cmbAltSecondDelim.Text, CInt(txtAltFirstNum.Text), CInt(txtAltLastNum.Text), bLeadingZeros)
+               Labels.GenerateLabels(txtAltFirstConst.Text, cmbAltFirstDelim.Text, cmbAltFirstSeq.Text, cmbAltLastSeq.Text, cmbAltSecondDelim.Text, CInt(txtAltFirstNum.Text), CInt(txtAltLastNum.Text), bLeadingZeros)
 
                ' The four sample captions are filled only when at least four labels were
                ' produced. With fewer, all four are blanked rather than partly filled. The result
@@ -213,7 +213,7 @@ Partial Public Class frmMain
            Else
                ' The arguments are the four first values interleaved with the three delimiters,
                ' then the four last values. Swapping any pair changes the generated range.
-               Alpha_Labels.Labels.GenerateLabels(CInt(txtCompFirstNum1.Text), cmbCompDelim1.Text, CInt(txtCompFirstNum2.Text), cmbCompDelim2.Text, CInt(txtCompFirstNum3.Text), cmbCompDelim3.Text, CInt(txtCompFirstNum4.Text), CInt(txtCompLastNum1.Text), CInt(txtCompLastNum2.Text), CInt(txtCompLastNum3.Text), CInt(txtCompLastNum4.Text), bLeadingZeros)
+               Labels.GenerateLabels(CInt(txtCompFirstNum1.Text), cmbCompDelim1.Text, CInt(txtCompFirstNum2.Text), cmbCompDelim2.Text, CInt(txtCompFirstNum3.Text), cmbCompDelim3.Text, CInt(txtCompFirstNum4.Text), CInt(txtCompLastNum1.Text), CInt(txtCompLastNum2.Text), CInt(txtCompLastNum3.Text), CInt(txtCompLastNum4.Text), bLeadingZeros)
 
                If myLabels.TotalLabels >= 4 Then
                    lblComp1.Text = myLabels.Item(0)
@@ -235,7 +235,7 @@ Partial Public Class frmMain
    End Sub
 
    Public Sub GenerateFreeText()
-       Alpha_Labels.Labels.GenerateFreeTextLabels()
+       Labels.GenerateFreeTextLabels()
    End Sub
 
    Private Sub PrintLeadingZerosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintLeadingZerosToolStripMenuItem.Click
@@ -457,8 +457,8 @@ Partial Public Class frmMain
        ' While bStartUp is True a selection change is ignored and the font is left as it is.
        If bStartUp = False Then
            ' Only the family changes; size and style are carried over from the current font.
-           Dim myFont As New Font(FontFamilyToolStripComboBox.SelectedItem.ToString, Alpha_Labels.Labels.Font.Size, Alpha_Labels.Labels.Font.Style)
-           Alpha_Labels.Labels.Font = myFont
+           Dim myFont As New Font(FontFamilyToolStripComboBox.SelectedItem.ToString, Labels.Font.Size, Labels.Font.Style)
+           Labels.Font = myFont
            ' The new font is assigned before CheckFit runs, so the fit check and ConfigureLabels
            ' both see it.
            CheckFit(myLabels.Name)
@@ -471,8 +471,8 @@ Partial Public Class frmMain
        If bStartUp = False Then
            ' CSng parses the selected item's text, so an item that is not a number throws
            ' InvalidCastException. Family and style are kept.
-           Dim myFont As New Font(Alpha_Labels.Labels.Font.Name, CSng(FontSizeToolStripComboBox.SelectedItem.ToString), Alpha_Labels.Labels.Font.Style)
-           Alpha_Labels.Labels.Font = myFont
+           Dim myFont As New Font(Labels.Font.Name, CSng(FontSizeToolStripComboBox.SelectedItem.ToString), Labels.Font.Style)
+           Labels.Font = myFont
            CheckFit(myLabels.Name)
            ConfigureLabels()
        End If
@@ -638,7 +638,7 @@ Partial Public Class frmMain
        ' The key must match an entry in LabelDefinitions and the string assigned to
        ' myLabels.Name. The print handlers compare that name against the cable label names to
        ' choose orientation.
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("RapidNetPanelSingleFourWay"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("RapidNetPanelSingleFourWay"), clsLabelDetail)
        myLabels.Name = "RapidNetPanelSingleFourWay"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -647,7 +647,7 @@ Partial Public Class frmMain
    Private Sub PortLabelFourPortToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortLabelFourPortToolStripMenuItem.Click
        SwitchAllLabelsOff()
        PortLabelFourPortToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("RapidNetPanelPortsFourWay"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("RapidNetPanelPortsFourWay"), clsLabelDetail)
        myLabels.Name = "RapidNetPanelPortsFourWay"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -656,7 +656,7 @@ Partial Public Class frmMain
    Private Sub IDPanelMenuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IDPanelMenuToolStripMenuItem.Click
        SwitchAllLabelsOff()
        IDPanelMenuToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("IDPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("IDPanel"), clsLabelDetail)
        myLabels.Name = "IDPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -665,7 +665,7 @@ Partial Public Class frmMain
    Private Sub MegabandToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MegabandToolStripMenuItem.Click
        SwitchAllLabelsOff()
        MegabandToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("MegabandPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("MegabandPanel"), clsLabelDetail)
        myLabels.Name = "MegabandPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -675,7 +675,7 @@ Partial Public Class frmMain
    Private Sub AlphaSnapLowDensityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaSnapLowDensityToolStripMenuItem.Click
        SwitchAllLabelsOff()
        AlphaSnapLowDensityToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("AlphaSnap12PortPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("AlphaSnap12PortPanel"), clsLabelDetail)
        myLabels.Name = "AlphaSnap12PortPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -684,7 +684,7 @@ Partial Public Class frmMain
    Private Sub AlphaSnapToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaSnapToolStripMenuItem.Click
        SwitchAllLabelsOff()
        AlphaSnapToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("AlphaSnap16PortPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("AlphaSnap16PortPanel"), clsLabelDetail)
        myLabels.Name = "AlphaSnap16PortPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -693,7 +693,7 @@ Partial Public Class frmMain
    Private Sub AlphaSnapHighDensityToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaSnapHighDensityToolStripMenuItem.Click
        SwitchAllLabelsOff()
        AlphaSnapHighDensityToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("AlphaSnap24PortPanel"), clsLabelDetail)
        myLabels.Name = "AlphaSnap24PortPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -702,7 +702,7 @@ Partial Public Class frmMain
    Private Sub GlobalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlobalToolStripMenuItem.Click
        SwitchAllLabelsOff()
        GlobalToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("GlobalPanel"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("GlobalPanel"), clsLabelDetail)
        myLabels.Name = "GlobalPanel"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -711,7 +711,7 @@ Partial Public Class frmMain
    Private Sub GlobalBottomPortsMenuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlobalBottomPortsMenuToolStripMenuItem.Click
        SwitchAllLabelsOff()
        GlobalBottomPortsMenuToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("GlobalPanelBottomPorts"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("GlobalPanelBottomPorts"), clsLabelDetail)
        myLabels.Name = "GlobalPanelBottomPorts"
        CheckFit(myLabels.Name)
        LoadImage()
@@ -720,7 +720,7 @@ Partial Public Class frmMain
    Private Sub GlobalSingleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlobalSingleToolStripMenuItem.Click
        SwitchAllLabelsOff()
        GlobalSingleToolStripMenuItem.Checked = True
-       LabelType = CType(Me.Labels.LabelDefinitions.Item("GlobalPanelSingle"), clsLabelDetail)
+       LabelType = CType(Me.Definitions.LabelDefinitions.Item("GlobalPanelSingle"), clsLabelDetail)
        myLabels.Name = "GlobalPanelSingle"
        CheckFit(myLabels.Name)
        LoadImage()

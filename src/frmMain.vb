@@ -204,8 +204,7 @@ Partial Public Class frmMain
     Private bStartUp As Boolean
     Private bLeadingZeros As Boolean
     ''' <summary>
-    ''' Inside this class a bare Labels in an expression finds this field, of type
-    ''' clsLabelDefinitions, and not the Labels type that myLabels is declared with.
+    ''' Every label layout, looked up by the label type's name.
     ''' </summary>
-    Private Labels As clsLabelDefinitions
+    Private Definitions As clsLabelDefinitions
 End Class
