@@ -90,7 +90,7 @@ Public Class Labels
         End Set
     End Property
     'add label to the end of the array
-    Public Sub add(ByVal label As String)
+    Public Sub Add(ByVal label As String)
         _Labels.Add(label)
 
     End Sub
@@ -109,7 +109,6 @@ Public Class Labels
     End Sub
     'separate subs called depending on how many suffix and delims labels will have
     Public Shared Sub GenerateLabels(ByVal nFirstNum As Integer, ByVal nLastNum As Integer, ByVal bLeadingZero As Boolean)
-        Dim sLabel As String = ""
         Dim sLeading As String = ""
 
         _Labels.Clear()
@@ -122,11 +121,9 @@ Public Class Labels
                 For y As Integer = Len(CStr(X)) To (Len(CStr(nLastNum)) - 1)
                     sLeading &= "0"
                 Next
-                sLabel = (sLeading & CStr(X))
-                _Labels.Add(sLabel)
+                _Labels.Add(sLeading & CStr(X))
             Else
-                sLabel = CStr(X)
-                _Labels.Add(sLabel)
+                _Labels.Add(CStr(X))
             End If
         Next
 
@@ -188,9 +185,9 @@ Public Class Labels
                         For Z As Integer = Len(CStr(X)) To (Len(CStr(nLastNum)) - 1)
                             sLeading &= "0"
                         Next
-                        _Labels.Add(sFirstConst & sFirstDelim & sLeading & CStr(X) & sSecondDelim & Chr(Y.ToString + 65))
+                        _Labels.Add(sFirstConst & sFirstDelim & sLeading & CStr(X) & sSecondDelim & Chr(Y + 65))
                     Else
-                        _Labels.Add(sFirstConst & sFirstDelim & CStr(X) & sSecondDelim & Chr(Y.ToString + 65))
+                        _Labels.Add(sFirstConst & sFirstDelim & CStr(X) & sSecondDelim & Chr(Y + 65))
                     End If
                 Next
             ElseIf sFirstSeq = "V" Then
@@ -245,9 +242,9 @@ Public Class Labels
                         For Z As Integer = Len(CStr(X)) To (Len(CStr(nLastNum)) - 1)
                             sLeading &= "0"
                         Next
-                        _Labels.Add(sFirstConst & sFirstDelim & Chr(Y.ToString + 65) & sSecondDelim & sLeading & CStr(X))
+                        _Labels.Add(sFirstConst & sFirstDelim & Chr(Y + 65) & sSecondDelim & sLeading & CStr(X))
                     Else
-                        _Labels.Add(sFirstConst & sFirstDelim & Chr(Y.ToString + 65) & sSecondDelim & CStr(X))
+                        _Labels.Add(sFirstConst & sFirstDelim & Chr(Y + 65) & sSecondDelim & CStr(X))
                     End If
                 Next
             Next
@@ -275,11 +272,11 @@ Public Class Labels
     ''' label count is the product of the four range sizes: 1-2, 1-12, 1-1, 1-10 gives 240. An empty
     ''' range at any level leaves the list empty.
     ''' </summary>
-    Public Shared Sub GenerateLabels(ByVal sFirstNum1 As Integer, ByVal sDelim1 As String, _
-    ByVal sFirstNum2 As Integer, ByVal sDelim2 As String, _
-    ByVal sFirstNum3 As Integer, ByVal sDelim3 As String, _
-    ByVal sFirstNum4 As Integer, _
-    ByVal sLastNum1 As Integer, ByVal sLastNum2 As Integer, ByVal sLastNum3 As Integer, ByVal sLastNum4 As Integer, ByVal bLeadingZero As Boolean)
+    Public Shared Sub GenerateLabels(ByVal nFirstNum1 As Integer, ByVal sDelim1 As String, _
+    ByVal nFirstNum2 As Integer, ByVal sDelim2 As String, _
+    ByVal nFirstNum3 As Integer, ByVal sDelim3 As String, _
+    ByVal nFirstNum4 As Integer, _
+    ByVal nLastNum1 As Integer, ByVal nLastNum2 As Integer, ByVal nLastNum3 As Integer, ByVal nLastNum4 As Integer, ByVal bLeadingZero As Boolean)
         _Labels.Clear()
 
         Dim sLabel1 As String
@@ -288,11 +285,11 @@ Public Class Labels
         Dim sLabel4 As String
         Dim sLeading As String
 
-        For A As Integer = sFirstNum1 To sLastNum1
+        For A As Integer = nFirstNum1 To nLastNum1
             sLabel1 = ""
             sLeading = ""
             If bLeadingZero = True Then
-                For Z As Integer = A.ToString.Length To (Len(CStr(sLastNum1)) - 1)
+                For Z As Integer = A.ToString.Length To (Len(CStr(nLastNum1)) - 1)
                     sLeading &= "0"
                 Next
                 ' sLabel1 already ends with sDelim1, so the inner loops only append their own
@@ -302,11 +299,11 @@ Public Class Labels
                 sLabel1 = CStr(A) & sDelim1
             End If
 
-            For B As Integer = sFirstNum2 To sLastNum2
+            For B As Integer = nFirstNum2 To nLastNum2
                 sLeading = ""
                 sLabel2 = ""
                 If bLeadingZero = True Then
-                    For Z As Integer = B.ToString.Length To (Len(CStr(sLastNum2)) - 1)
+                    For Z As Integer = B.ToString.Length To (Len(CStr(nLastNum2)) - 1)
                         sLeading &= "0"
                     Next
                     sLabel2 = (sLabel2 & sLeading & CStr(B) & sDelim2)
@@ -316,12 +313,12 @@ Public Class Labels
                 End If
 
 
-                For C As Integer = sFirstNum3 To sLastNum3
+                For C As Integer = nFirstNum3 To nLastNum3
                     sLeading = ""
                     sLabel3 = ""
 
                     If bLeadingZero = True Then
-                        For Z As Integer = C.ToString.Length To (Len(CStr(sLastNum3)) - 1)
+                        For Z As Integer = C.ToString.Length To (Len(CStr(nLastNum3)) - 1)
                             sLeading &= "0"
                         Next
                         sLabel3 = (sLabel3 & sLeading & CStr(C) & sDelim3)
@@ -331,11 +328,11 @@ Public Class Labels
 
                     End If
 
-                    For D As Integer = sFirstNum4 To sLastNum4
+                    For D As Integer = nFirstNum4 To nLastNum4
                         sLeading = ""
                         sLabel4 = ""
                         If bLeadingZero = True Then
-                            For Z As Integer = D.ToString.Length To (Len(CStr(sLastNum4)) - 1)
+                            For Z As Integer = D.ToString.Length To (Len(CStr(nLastNum4)) - 1)
                                 sLeading &= "0"
                             Next
                             sLabel4 = (sLabel4 & sLeading & CStr(D))

@@ -6,11 +6,11 @@ Public Class clsLabelDetail
 
     Private _size As Rectangle
     Private _count As Short ' number of label rectangles on a Label Image
-    Private _Name As String
+    Private _LabelTitle As String
 
 
-    Private _StripDimensions As SizeF
-    Private _Labelrows As Short
+    Private _StripSize As SizeF
+    Private _RowsPerPage As Short
     Private _LabelsPerRow As Short
     Private _ImageIndex As Short
 
@@ -61,28 +61,28 @@ Public Class clsLabelDetail
 
     Public Property LabelTitle() As String
         Get
-            Return _Name
+            Return _LabelTitle
         End Get
         Set(ByVal value As String)
-            _Name = value
+            _LabelTitle = value
         End Set
     End Property
 
     Public Property StripSize() As SizeF
         Get
-            Return _StripDimensions
+            Return _StripSize
         End Get
         Set(ByVal nStripSize As SizeF)
-            _StripDimensions = nStripSize
+            _StripSize = nStripSize
         End Set
     End Property
 
     Public Property RowsPerPage() As Short
         Get
-            Return _Labelrows
+            Return _RowsPerPage
         End Get
         Set(ByVal nRowsPerPage As Short)
-            _Labelrows = nRowsPerPage
+            _RowsPerPage = nRowsPerPage
         End Set
     End Property
 

@@ -998,7 +998,7 @@ Partial Public Class frmMain
             lstLabels.Items.Add(txtLabelText.Text)
             ' The list box and myLabels are added to together, so the display stays in step with
             ' what gets printed. No duplicate check is made.
-            myLabels.add(txtLabelText.Text)
+            myLabels.Add(txtLabelText.Text)
             ' Selecting all the text lets the next entry be typed straight over it.
             txtLabelText.SelectionStart = 0
             txtLabelText.SelectionLength = txtLabelText.Text.Length

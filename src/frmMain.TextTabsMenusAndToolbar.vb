@@ -336,7 +336,7 @@ Partial Public Class frmMain
        ' lstLabels and myLabels are kept in step item by item; the move and delete handlers use a
        ' list box index directly as a myLabels index.
        lstLabels.Items.Add(txtLabelText.Text)
-       myLabels.add(txtLabelText.Text)
+       myLabels.Add(txtLabelText.Text)
        RefreshCompleteListing()
    End Sub
 
@@ -375,7 +375,7 @@ Partial Public Class frmMain
                ' empty string and is added as an empty label.
                If strLine IsNot Nothing Then
                    lstLabels.Items.Add(strLine)
-                   myLabels.add(strLine)
+                   myLabels.Add(strLine)
                End If
            Loop Until strLine Is Nothing
            RefreshCompleteListing()
