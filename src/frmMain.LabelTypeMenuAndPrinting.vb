@@ -704,9 +704,6 @@ Partial Public Class frmMain
         Dim labelSize As SizeF
 
         e.PageSettings.Landscape = True
-
-        oLabelDetail = New clsLabelDetail
-
         oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         ' Unit Single Port is 13mm wide, 46mm high
@@ -841,9 +838,6 @@ Partial Public Class frmMain
         ' There are 7 rows per page for 30mm high labels or 4 rows per page if 52.5mm high
 
         Brsh = New SolidBrush(Labels.Colour)
-
-        oLabelDetail = New clsLabelDetail
-
         oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         LabelRec = oLabelDetail.Size
@@ -932,9 +926,6 @@ Partial Public Class frmMain
         ' There are 7 rows per page for 30mm high labels or 4 rows per page if 52.5mm high
 
         Brsh = New SolidBrush(Labels.Colour)
-
-        oLabelDetail = New clsLabelDetail
-
         oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         LabelRec = oLabelDetail.Size
@@ -1022,9 +1013,6 @@ Partial Public Class frmMain
         ' There are 7 rows per page for 30mm high labels or 4 rows per page if 52.5mm high
 
         Brsh = New SolidBrush(Labels.Colour)
-
-        oLabelDetail = New clsLabelDetail
-
         oLabelDetail = CType(Definitions.LabelDefinitions(myLabels.Name), clsLabelDetail)
 
         ' Cell width and height keep their fractional parts, while the positions below are rounded

@@ -8,11 +8,6 @@ Imports System.Reflection
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region " Form level variables and declarations"
-
-
-#End Region
-
     ''' <summary>
     ''' Prints one landscape page of outlet labels per call, starting at nThisLabel, and sets
     ''' HasMorePages while labels remain.
@@ -40,9 +35,6 @@ Partial Public Class frmMain
 
         myBrush = New SolidBrush(Labels.Colour)
 
-        thisLabelDetail = New clsLabelDetail
-        ' The layout comes entirely from the definition stored under the current label name; the
-        ' new instance above is replaced straight away.
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
 
         ' StripSize is a SizeF, unlike the Rectangle Size used by the other label types, so the
@@ -88,7 +80,7 @@ Partial Public Class frmMain
 
                 .DrawString(myLabels.Item(nThisLabel), _
                             Labels.Font, _
-                            CType(myBrush, Brush), _
+                            myBrush, _
                             nLabelLeft + (labelSize.Width / 2) - StringWidth, _
                             nTop + (labelSize.Height / 2) - StringHeight)
             End With
@@ -146,8 +138,6 @@ Partial Public Class frmMain
         nLabelsPerRow = 4
 
         myBrush = New SolidBrush(Labels.Colour)
-
-        thisLabelDetail = New clsLabelDetail
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
 
         labelSize = thisLabelDetail.Size
@@ -183,7 +173,7 @@ Partial Public Class frmMain
 
                 .DrawString(myLabels.Item(nThisLabel), _
                             Labels.Font, _
-                            CType(myBrush, Brush), _
+                            myBrush, _
                             CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
                             CSng(nTop + (labelSize.Height / 2) - StringHeight))
             End With
@@ -234,8 +224,6 @@ Partial Public Class frmMain
         Dim x As Integer = 20
         Dim y As Integer = 20
         nLabelsPerRow = 4
-
-        thisLabelDetail = New clsLabelDetail
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
 
@@ -334,8 +322,6 @@ Partial Public Class frmMain
         nYOffset = 24.6 * nLabelsPerRow
 
         myBrush = New SolidBrush(Labels.Colour)
-
-        thisLabelDetail = New clsLabelDetail
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
@@ -368,7 +354,7 @@ Partial Public Class frmMain
 
                 .DrawString(myLabels.Item(nThisLabel), _
                             Labels.Font, _
-                            CType(myBrush, Brush), _
+                            myBrush, _
                             CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
                             CSng(nTop + (labelSize.Height / 2) - StringHeight))
             End With
@@ -424,8 +410,6 @@ Partial Public Class frmMain
         nYOffset = 24.6 * nLabelsPerRow
 
         myBrush = New SolidBrush(Labels.Colour)
-
-        thisLabelDetail = New clsLabelDetail
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
@@ -457,7 +441,7 @@ Partial Public Class frmMain
 
                     .DrawString(myLabels.Item(nThisLabel), _
                                 Labels.Font, _
-                                CType(myBrush, Brush), _
+                                myBrush, _
                                 CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
                                 CSng(nTop + (labelSize.Height / 2) - StringHeight))
                 End With
@@ -515,8 +499,6 @@ Partial Public Class frmMain
         myBrush = New SolidBrush(Labels.Colour)
         ' Both brushes are created once and reused for every label on the page.
         MyBackGroundBrush = New SolidBrush(Labels.BackgroundColour)
-
-        thisLabelDetail = New clsLabelDetail
         thisLabelDetail = CType(Definitions.LabelDefinitions.Item(myLabels.Name), clsLabelDetail)
         labelSize = thisLabelDetail.Size
         ' Verify the label will fit
@@ -548,7 +530,7 @@ Partial Public Class frmMain
 
                 .DrawString(myLabels.Item(nThisLabel), _
                             Labels.Font, _
-                            CType(myBrush, Brush), _
+                            myBrush, _
                             CSng(nLabelLeft + (labelSize.Width / 2) - StringWidth), _
                             CSng(nTop + (labelSize.Height / 2) - StringHeight))
             End With
@@ -1010,21 +992,12 @@ Partial Public Class frmMain
 
     End Sub
 
-#Region "Form level Variables"
-#End Region
-
     Private Sub LoadImage()
         ' This sub routine is used to switch the image on the screen
         Try
-            Dim strPath As String
-            Dim nImageIndex As Short
-            nImageIndex = LabelType.ImageIndex
-
-            strPath = Application.StartupPath.ToString
-
             ' The picture file is named by the image index; for example, index 3 loads
             ' "images\3.jpg" under the start-up folder.
-            pictboxProduct.Image = Image.FromFile(System.IO.Path.Combine(strPath, "images", nImageIndex & ".jpg"))
+            pictboxProduct.Image = Image.FromFile(System.IO.Path.Combine(Application.StartupPath, "images", LabelType.ImageIndex & ".jpg"))
 
         Catch ex As Exception
             ' A missing or unreadable picture leaves the box empty rather than showing the last type's.
@@ -1166,10 +1139,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ProcessFontEmphasis()
-        Dim NewFont As Font
-        Dim style As FontStyle = CType(0, FontStyle)
-
-        style = FontStyle.Regular
+        Dim style As FontStyle = FontStyle.Regular
 
         If ToolStripButtonBold.Checked = True Then
             style = style Or FontStyle.Bold
@@ -1191,10 +1161,7 @@ Partial Public Class frmMain
 
         ' Family, size and unit are kept. The style is rebuilt only from the three toolbar
         ' buttons, so any other style chosen in the font dialog, such as strikeout, is dropped.
-        NewFont = New Font(Labels.Font.FontFamily, Labels.Font.Size, style, Labels.Font.Unit)
-
-        ' Assign the font to the label
-        Labels.Font = NewFont
+        Labels.Font = New Font(Labels.Font.FontFamily, Labels.Font.Size, style, Labels.Font.Unit)
 
         ConfigureLabels()
 
@@ -1219,7 +1186,7 @@ Partial Public Class frmMain
         For ss = 6 To 48 Step 2
             FontSizeToolStripComboBox.Items.Add(ss)
         Next
-        FontSizeToolStripComboBox.Text = CStr(8)
+        FontSizeToolStripComboBox.Text = "8"
     End Sub
 
 #End Region

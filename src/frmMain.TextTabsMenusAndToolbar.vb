@@ -457,8 +457,7 @@ Partial Public Class frmMain
        ' While bStartUp is True a selection change is ignored and the font is left as it is.
        If bStartUp = False Then
            ' Only the family changes; size and style are carried over from the current font.
-           Dim myFont As New Font(FontFamilyToolStripComboBox.SelectedItem.ToString, Labels.Font.Size, Labels.Font.Style)
-           Labels.Font = myFont
+           Labels.Font = New Font(FontFamilyToolStripComboBox.SelectedItem.ToString, Labels.Font.Size, Labels.Font.Style)
            ' The new font is assigned before CheckFit runs, so the fit check and ConfigureLabels
            ' both see it.
            CheckFit(myLabels.Name)
@@ -471,8 +470,7 @@ Partial Public Class frmMain
        If bStartUp = False Then
            ' CSng parses the selected item's text, so an item that is not a number throws
            ' InvalidCastException. Family and style are kept.
-           Dim myFont As New Font(Labels.Font.Name, CSng(FontSizeToolStripComboBox.SelectedItem.ToString), Labels.Font.Style)
-           Labels.Font = myFont
+           Labels.Font = New Font(Labels.Font.Name, CSng(FontSizeToolStripComboBox.SelectedItem.ToString), Labels.Font.Style)
            CheckFit(myLabels.Name)
            ConfigureLabels()
        End If
@@ -512,7 +510,7 @@ Partial Public Class frmMain
    End Sub
 
    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
-       Call PrintPreview()
+       PrintPreview()
    End Sub
 
    ''' <summary>
