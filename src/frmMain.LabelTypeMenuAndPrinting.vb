@@ -697,8 +697,8 @@ Partial Public Class frmMain
 
         Dim Brsh As SolidBrush
 
-        Dim nBarcodeY_Current As Integer
-        Dim nBarcodeX_Current As Integer
+        Dim nCellTop As Integer
+        Dim nCellLeft As Integer
 
         Dim LabelRec As Rectangle
         Dim labelSize As SizeF
@@ -738,24 +738,24 @@ Partial Public Class frmMain
                     nTextcentre = CInt(textSize.Width / 2)
                     nTextMiddle = CInt(textSize.Height / 2)
 
-                    ' Barcode Location
+                    ' Cell location
                     ' Set the next printing area left
 
                     ' Draws each the text for each unit - units per page times page = total labels to print,
                     ' hence if the units printed is less than that number, it is not finished
 
-                    nBarcodeY_Current = CInt(TopMargin + labelSize.Height * CurrentRow) ' Vertical Position for the barcode
+                    nCellTop = CInt(TopMargin + labelSize.Height * CurrentRow) ' Vertical position for the cell
 
                     ' For example, with labelSize.Width 50 and the fourth cell in the row
                     ' (nLabelsDrawn 3), X = 20 + 150 = 170.
-                    nBarcodeX_Current = CInt(LeftMargin + labelSize.Width * nLabelsDrawn)          ' Horizontal Positin for the barcode
+                    nCellLeft = CInt(LeftMargin + labelSize.Width * nLabelsDrawn)          ' Horizontal position for the cell
 
                     ' Creates the Cell/Label with a black border and a white background
                     Using BGBrsh As New SolidBrush(Labels.BackgroundColour)
-                        e.Graphics.FillRectangle(BGBrsh, nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
+                        e.Graphics.FillRectangle(BGBrsh, nCellLeft, nCellTop, labelSize.Width, labelSize.Height)
                     End Using
                     ' Every cell gets a black outline whatever the background colour.
-                    e.Graphics.DrawRectangle(Pens.Black, nBarcodeX_Current, nBarcodeY_Current, labelSize.Width, labelSize.Height)
+                    e.Graphics.DrawRectangle(Pens.Black, nCellLeft, nCellTop, labelSize.Width, labelSize.Height)
 
                     ' Measures the Size of the string for this particular printer
                     textSize = e.Graphics.MeasureString(myLabels.Item(nThisLabel), Labels.Font)
