@@ -540,10 +540,6 @@ Partial Public Class frmMain
             Else
                 PrintDocument1.DefaultPageSettings.Landscape = True
             End If
-            ' 20080706 nThisLabel must be reset to 0 before printing, otherwise subsequent printjobs
-            ' will skip the first labels, which can result in printing half-filled pages
-            nThisLabel = 0
-
             ' Debug.WriteLine is compiled only into debug builds, so this has no effect in a
             ' release build.
             Debug.WriteLine(myLabels.TotalLabels)
